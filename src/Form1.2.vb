@@ -28,7 +28,7 @@ Partial Public Class Form1
     ''' end date has passed. The grids, filters and colours are set up before the trial check, so
     ''' this work is already done on the run that closes.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim gettoday As Date
         Dim licensekey1, licensekey2 As String
         Dim mode, sub1, sub2 As String

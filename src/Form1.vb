@@ -50,7 +50,7 @@ Partial Public Class Form1
     Friend WithEvents 支払方法 As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' HasChanges counts added, modified and deleted rows in every table of the dataset. It is
         ' read once, so exactly one of the two backup prompts below is shown.
