@@ -644,6 +644,7 @@ Partial Class Form1
         '
         '支出データDataGridView
         '
+        Me.支出データDataGridView.AllowUserToAddRows = False
         Me.支出データDataGridView.AutoGenerateColumns = False
         Me.支出データDataGridView.BackgroundColor = System.Drawing.Color.Lavender
         Me.支出データDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn6, Me.支払方法, Me.DataGridViewTextBoxColumn9})
@@ -856,6 +857,7 @@ Partial Class Form1
         '
         '収入データDataGridView
         '
+        Me.収入データDataGridView.AllowUserToAddRows = False
         Me.収入データDataGridView.AutoGenerateColumns = False
         Me.収入データDataGridView.BackgroundColor = System.Drawing.Color.Lavender
         Me.収入データDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27})

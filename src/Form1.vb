@@ -175,4 +175,51 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub バックアップと復元ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バックアップと復元ToolStripMenuItem.Click
+        バックアップForm.ShowDialog()
+    End Sub
+
+    Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
+        MessageBox.Show(My.Application.Info.ProductName & " バージョン " & My.Application.Info.Version.ToString(), "バージョン情報")
+    End Sub
+
+    Private Sub マニュアルToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles マニュアルToolStripMenuItem.Click
+        MessageBox.Show(File.ReadAllText(Path.Combine(My.Application.Info.DirectoryPath, "マニュアル.txt")), "マニュアル")
+    End Sub
+
+    '固定費から支出データへ
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        Form2.Show()
+    End Sub
+
+    '日記
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
+        Form3.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Buttons 33 to 35 show one master, 支出 (with its search box), 仕訳 or 固定費, as Form1_Load
+    ''' shows the first.
+    ''' </summary>
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
+        GroupBox1.Visible = True
+        GroupBox7.Visible = True
+        GroupBox2.Visible = False
+        GroupBox3.Visible = False
+    End Sub
+
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
+        GroupBox1.Visible = False
+        GroupBox7.Visible = False
+        GroupBox2.Visible = True
+        GroupBox3.Visible = False
+    End Sub
+
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
+        GroupBox1.Visible = False
+        GroupBox7.Visible = False
+        GroupBox2.Visible = False
+        GroupBox3.Visible = True
+    End Sub
+
 End Class

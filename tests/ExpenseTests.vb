@@ -1,0 +1,38 @@
+Public Class ExpenseTests
+
+    Private Shared Function Dated(ByVal day As Date) As String
+        Return day.ToString("yyyy/MM/dd") & "(" & "日月火水木金土".Substring(day.DayOfWeek, 1) & ")"
+    End Function
+
+    <Fact>
+    Public Sub ExpenseIsAddedDatedSavedRedatedAndDeleted()
+        Using program As New ProgramRunner()
+            program.Execute("INSERT INTO 仕訳 (仕訳) VALUES ('食費');")
+            program.Start()
+            Dim form = program.Form
+            Dim first As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
+            program.Run(Sub() form.DateTimePicker1.Value = first)
+            program.Click(form.新規追加Button)
+            program.Run(Sub()
+                            Dim row = form.支出データDataGridView.CurrentRow
+                            row.Cells(2).Value = "パン"
+                            row.Cells(3).Value = 300
+                            row.Cells(4).Value = "食費"
+                        End Sub)
+            program.Click(form.保存Button)
+            Assert.Equal({Dated(first)}, program.Query("SELECT 支出日 FROM 支出データ WHERE 支出内容 = 'パン' AND 金額 = 300 AND 仕訳 = '食費'"))
+
+            program.Run(Sub() form.DateTimePicker1.Value = first.AddDays(1))
+            program.CellEvent(form.支出データDataGridView, "CellDoubleClick", 2, 0)
+            program.Click(form.保存Button)
+            Assert.Equal({Dated(first.AddDays(1))}, program.Query("SELECT 支出日 FROM 支出データ"))
+
+            program.Answer(DialogResult.Yes)
+            program.Click(form.削除Button)
+            program.Click(form.保存Button)
+            Assert.Empty(program.Query("SELECT 支出日 FROM 支出データ"))
+            Assert.Equal({"保存しました", "保存しました", "選択したデータを削除しますか?", "削除しました、保存してください。", "保存しました"}, program.Messages.Skip(2))
+        End Using
+    End Sub
+
+End Class
