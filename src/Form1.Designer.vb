@@ -776,6 +776,7 @@ Partial Class Form1
         '
         '支出DataGridView
         '
+        Me.支出DataGridView.AllowUserToAddRows = False
         Me.支出DataGridView.AutoGenerateColumns = False
         Me.支出DataGridView.BackgroundColor = System.Drawing.Color.Lavender
         Me.支出DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
@@ -1518,6 +1519,7 @@ Partial Class Form1
         '
         '支出DataGridView1
         '
+        Me.支出DataGridView1.AllowUserToAddRows = False
         Me.支出DataGridView1.BackgroundColor = System.Drawing.Color.Thistle
         Me.支出DataGridView1.DataSource = Me.支出BindingSource
         Me.支出DataGridView1.EnableHeadersVisualStyles = False
@@ -1563,6 +1565,7 @@ Partial Class Form1
         '
         '仕訳DataGridView
         '
+        Me.仕訳DataGridView.AllowUserToAddRows = False
         Me.仕訳DataGridView.AutoGenerateColumns = False
         Me.仕訳DataGridView.BackgroundColor = System.Drawing.Color.PowderBlue
         Me.仕訳DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29})
@@ -1624,6 +1627,7 @@ Partial Class Form1
         '
         '固定費DataGridView
         '
+        Me.固定費DataGridView.AllowUserToAddRows = False
         Me.固定費DataGridView.BackgroundColor = System.Drawing.Color.LightPink
         Me.固定費DataGridView.DataSource = Me.固定費BindingSource
         Me.固定費DataGridView.EnableHeadersVisualStyles = False

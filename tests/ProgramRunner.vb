@@ -3,6 +3,9 @@ Imports System.Reflection
 Imports System.Threading
 Imports Mono.Data.Sqlite
 
+' Every test runs the program in the one process, with its current directory and settings.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Starts the program as its start does, with a fresh database in a folder of its own as the
 ''' current directory, on a thread of its own. Its modal boxes are answered from a queue: a
@@ -17,6 +20,7 @@ Public Class ProgramRunner
     Private ReadOnly _answers As New Queue(Of Object)
     Private ReadOnly _shown As New ManualResetEvent(False)
     Private _thread As Thread
+    Private _app As My.MyApplication
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
@@ -72,8 +76,8 @@ Public Class ProgramRunner
                 AddHandler timer.Tick, AddressOf AnswerBoxes
                 timer.Start()
                 Try
-                    Dim app As New My.MyApplication()
-                    app.Run(New String() {})
+                    _app = New My.MyApplication()
+                    _app.Run(New String() {})
                 Catch ex As Exception
                     Messages.Add(ex.ToString())
                 End Try
@@ -81,9 +85,14 @@ Public Class ProgramRunner
             End Sub)
         _thread.SetApartmentState(ApartmentState.STA)
         _thread.Start()
+        Dim waited As Integer = 0
         While Not _shown.WaitOne(50)
             If Not _thread.IsAlive Then
                 Return
+            End If
+            waited += 50
+            If waited > 30000 Then
+                Throw New TimeoutException("Form1 was not shown: " & String.Join(" / ", Messages))
             End If
         End While
     End Sub
@@ -123,7 +132,7 @@ Public Class ProgramRunner
 
     Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
         If Form Is Nothing Then
-            Form = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
+            Form = CType(GetType(ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(_app), Form1)
             If Form IsNot Nothing Then
                 AddHandler Form.Shown, Sub() _shown.Set()
             End If
@@ -158,7 +167,7 @@ Public Class ProgramRunner
 
     ''' <summary>Closes the program if it still runs, leaving unsaved rows and taking no backup.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        If _thread IsNot Nothing AndAlso _thread.IsAlive Then
+        If _thread IsNot Nothing AndAlso _thread.IsAlive AndAlso Form.IsHandleCreated Then
             Dim unsaved As Boolean
             Run(Sub() unsaved = Form.誰でも家計簿DataSet.HasChanges())
             If unsaved Then
