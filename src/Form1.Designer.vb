@@ -1032,6 +1032,7 @@ Partial Class Form1
         '
         '収入データDataGridView1
         '
+        Me.収入データDataGridView1.AllowUserToAddRows = False
         Me.収入データDataGridView1.AutoGenerateColumns = False
         Me.収入データDataGridView1.BackgroundColor = System.Drawing.Color.MistyRose
         Me.収入データDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column14, Me.Column15, Me.Column16, Me.Column17, Me.Column18, Me.Column19, Me.Column20, Me.Column21, Me.Column22, Me.Column23, Me.Column24, Me.Column25, Me.Column26, Me.Column27, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31})
@@ -1235,6 +1236,7 @@ Partial Class Form1
         '
         '仕訳DataGridView1
         '
+        Me.仕訳DataGridView1.AllowUserToAddRows = False
         Me.仕訳DataGridView1.AutoGenerateColumns = False
         Me.仕訳DataGridView1.BackgroundColor = System.Drawing.Color.Azure
         Me.仕訳DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.仕訳, Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7, Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13})

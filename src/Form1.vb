@@ -222,4 +222,13 @@ Partial Public Class Form1
         GroupBox3.Visible = True
     End Sub
 
+    ''' <summary>
+    ''' Button27 and Button32 write the summary's income row into the first row of 収入データDataGridView1
+    ''' even when no income is listed, so the grid keeps its blank last row on the summary tab. Elsewhere
+    ''' it has none: Mono's grid takes a first row added to an empty list for one the user adds there.
+    ''' </summary>
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        収入データDataGridView1.AllowUserToAddRows = TabControl1.SelectedTab Is TabPage3
+    End Sub
+
 End Class

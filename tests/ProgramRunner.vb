@@ -122,6 +122,20 @@ Public Class ProgramRunner
             End Sub)
     End Sub
 
+    ''' <summary>Clicks something that opens a window, without waiting for it to close, and gives the window.</summary>
+    Public Function Open(Of T As Form)(ByVal click As Action) As T
+        Form.BeginInvoke(click)
+        For waited As Integer = 0 To 10000 Step 50
+            Dim window As T = Nothing
+            Run(Sub() window = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible))
+            If window IsNot Nothing Then
+                Return window
+            End If
+            Thread.Sleep(50)
+        Next
+        Throw New TimeoutException(GetType(T).Name & " was not opened: " & String.Join(" / ", Messages))
+    End Function
+
     ''' <summary>Raises one of a grid's cell events, such as CellClick, for a row and column.</summary>
     Public Sub CellEvent(ByVal grid As DataGridView, ByVal name As String, ByVal column As Integer, ByVal row As Integer)
         Run(Sub()
