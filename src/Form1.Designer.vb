@@ -113,7 +113,7 @@ Partial Class Form1
         Me.TextBox40 = New System.Windows.Forms.TextBox()
         Me.TextBox41 = New System.Windows.Forms.TextBox()
         Me.TextBox42 = New System.Windows.Forms.TextBox()
-        Me.収入データDataGridView1 = New 誰でも家計簿.集計DataGridView()
+        Me.収入データDataGridView1 = New 誰でも家計簿.空行DataGridView()
         Me.Column14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -143,7 +143,7 @@ Partial Class Form1
         Me.TextBox53 = New System.Windows.Forms.TextBox()
         Me.TextBox54 = New System.Windows.Forms.TextBox()
         Me.TextBox55 = New System.Windows.Forms.TextBox()
-        Me.仕訳DataGridView1 = New 誰でも家計簿.集計DataGridView()
+        Me.仕訳DataGridView1 = New 誰でも家計簿.空行DataGridView()
         Me.仕訳 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -1045,7 +1045,7 @@ Partial Class Form1
         '
         'Column14
         '
-        Me.Column14.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column14.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column14.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column14.HeaderText = ""
         Me.Column14.Name = "Column14"
@@ -1053,7 +1053,7 @@ Partial Class Form1
         '
         'Column15
         '
-        Me.Column15.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column15.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column15.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column15.HeaderText = "1月"
         Me.Column15.Name = "Column15"
@@ -1061,7 +1061,7 @@ Partial Class Form1
         '
         'Column16
         '
-        Me.Column16.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column16.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column16.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column16.HeaderText = "2月"
         Me.Column16.Name = "Column16"
@@ -1069,7 +1069,7 @@ Partial Class Form1
         '
         'Column17
         '
-        Me.Column17.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column17.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column17.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column17.HeaderText = "3月"
         Me.Column17.Name = "Column17"
@@ -1077,7 +1077,7 @@ Partial Class Form1
         '
         'Column18
         '
-        Me.Column18.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column18.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column18.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column18.HeaderText = "4月"
         Me.Column18.Name = "Column18"
@@ -1085,7 +1085,7 @@ Partial Class Form1
         '
         'Column19
         '
-        Me.Column19.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column19.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column19.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column19.HeaderText = "5月"
         Me.Column19.Name = "Column19"
@@ -1093,7 +1093,7 @@ Partial Class Form1
         '
         'Column20
         '
-        Me.Column20.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column20.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column20.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column20.HeaderText = "6月"
         Me.Column20.Name = "Column20"
@@ -1101,7 +1101,7 @@ Partial Class Form1
         '
         'Column21
         '
-        Me.Column21.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column21.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column21.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column21.HeaderText = "7月"
         Me.Column21.Name = "Column21"
@@ -1109,7 +1109,7 @@ Partial Class Form1
         '
         'Column22
         '
-        Me.Column22.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column22.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column22.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column22.HeaderText = "8月"
         Me.Column22.Name = "Column22"
@@ -1117,7 +1117,7 @@ Partial Class Form1
         '
         'Column23
         '
-        Me.Column23.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column23.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column23.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column23.HeaderText = "9月"
         Me.Column23.Name = "Column23"
@@ -1125,7 +1125,7 @@ Partial Class Form1
         '
         'Column24
         '
-        Me.Column24.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column24.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column24.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column24.HeaderText = "10月"
         Me.Column24.Name = "Column24"
@@ -1133,7 +1133,7 @@ Partial Class Form1
         '
         'Column25
         '
-        Me.Column25.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column25.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column25.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column25.HeaderText = "11月"
         Me.Column25.Name = "Column25"
@@ -1141,7 +1141,7 @@ Partial Class Form1
         '
         'Column26
         '
-        Me.Column26.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column26.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column26.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column26.HeaderText = "12月"
         Me.Column26.Name = "Column26"
@@ -1149,7 +1149,7 @@ Partial Class Form1
         '
         'Column27
         '
-        Me.Column27.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column27.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column27.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column27.HeaderText = "年計"
         Me.Column27.Name = "Column27"
@@ -1269,7 +1269,7 @@ Partial Class Form1
         '
         'Column1
         '
-        Me.Column1.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column1.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column1.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column1.HeaderText = "1月"
         Me.Column1.Name = "Column1"
@@ -1277,7 +1277,7 @@ Partial Class Form1
         '
         'Column2
         '
-        Me.Column2.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column2.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column2.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column2.HeaderText = "2月"
         Me.Column2.Name = "Column2"
@@ -1285,7 +1285,7 @@ Partial Class Form1
         '
         'Column3
         '
-        Me.Column3.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column3.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column3.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column3.HeaderText = "3月"
         Me.Column3.Name = "Column3"
@@ -1293,7 +1293,7 @@ Partial Class Form1
         '
         'Column4
         '
-        Me.Column4.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column4.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column4.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column4.HeaderText = "4月"
         Me.Column4.Name = "Column4"
@@ -1301,7 +1301,7 @@ Partial Class Form1
         '
         'Column5
         '
-        Me.Column5.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column5.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column5.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column5.HeaderText = "5月"
         Me.Column5.Name = "Column5"
@@ -1309,7 +1309,7 @@ Partial Class Form1
         '
         'Column6
         '
-        Me.Column6.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column6.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column6.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column6.HeaderText = "6月"
         Me.Column6.Name = "Column6"
@@ -1317,7 +1317,7 @@ Partial Class Form1
         '
         'Column7
         '
-        Me.Column7.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column7.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column7.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column7.HeaderText = "7月"
         Me.Column7.Name = "Column7"
@@ -1325,7 +1325,7 @@ Partial Class Form1
         '
         'Column8
         '
-        Me.Column8.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column8.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column8.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column8.HeaderText = "8月"
         Me.Column8.Name = "Column8"
@@ -1333,7 +1333,7 @@ Partial Class Form1
         '
         'Column9
         '
-        Me.Column9.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column9.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column9.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column9.HeaderText = "9月"
         Me.Column9.Name = "Column9"
@@ -1341,7 +1341,7 @@ Partial Class Form1
         '
         'Column10
         '
-        Me.Column10.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column10.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column10.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column10.HeaderText = "10月"
         Me.Column10.Name = "Column10"
@@ -1349,7 +1349,7 @@ Partial Class Form1
         '
         'Column11
         '
-        Me.Column11.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column11.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column11.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column11.HeaderText = "11月"
         Me.Column11.Name = "Column11"
@@ -1357,7 +1357,7 @@ Partial Class Form1
         '
         'Column12
         '
-        Me.Column12.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column12.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column12.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column12.HeaderText = "12月"
         Me.Column12.Name = "Column12"
@@ -1365,7 +1365,7 @@ Partial Class Form1
         '
         'Column13
         '
-        Me.Column13.CellTemplate = New 誰でも家計簿.集計DataGridViewCell()
+        Me.Column13.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
         Me.Column13.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column13.HeaderText = "年計"
         Me.Column13.Name = "Column13"

@@ -223,35 +223,3 @@ Partial Public Class Form1
     End Sub
 
 End Class
-
-''' <summary>
-''' The summary grids on Form1. Their blank last row stays blank: the summaries write into it when the
-''' filter lists no row, and Mono's grid would otherwise add a row to the list each time it moves onto it.
-''' </summary>
-Friend Class 集計DataGridView
-    Inherits System.Windows.Forms.DataGridView
-
-    Protected Overrides Sub OnUserAddedRow(ByVal e As System.Windows.Forms.DataGridViewRowEventArgs)
-    End Sub
-End Class
-
-''' <summary>
-''' The cells of the summary grids' unbound columns. A value written into the blank last row is kept
-''' there, as the summaries read it back; Mono's cell would give its new-row default instead.
-''' </summary>
-Friend Class 集計DataGridViewCell
-    Inherits System.Windows.Forms.DataGridViewTextBoxCell
-
-    Private _value As Object
-
-    Protected Overrides Function SetValue(ByVal rowIndex As Integer, ByVal value As Object) As Boolean
-        _value = value
-        Return MyBase.SetValue(rowIndex, value)
-    End Function
-
-    Public Overrides ReadOnly Property DefaultNewRowValue As Object
-        Get
-            Return _value
-        End Get
-    End Property
-End Class

@@ -26,7 +26,7 @@ Partial Class Form3
         Me.日記BindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.日記BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.誰でも家計簿DataSet = New 誰でも家計簿.誰でも家計簿DataSet()
-        Me.日記DataGridView = New System.Windows.Forms.DataGridView()
+        Me.日記DataGridView = New 誰でも家計簿.空行DataGridView()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -21,6 +21,8 @@ Public Class ProgramRunner
     Private ReadOnly _shown As New ManualResetEvent(False)
     Private _thread As Thread
     Private _app As My.MyApplication
+    ' Only the runner of the test that runs answers boxes, should an earlier program still be open.
+    Private Shared _current As ProgramRunner
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
@@ -69,6 +71,7 @@ Public Class ProgramRunner
 
     ''' <summary>Starts the program and waits until Form1 is shown or the program has ended.</summary>
     Public Sub Start()
+        _current = Me
         Directory.SetCurrentDirectory(Folder)
         _thread = New Thread(
             Sub()
@@ -136,6 +139,16 @@ Public Class ProgramRunner
         Throw New TimeoutException(GetType(T).Name & " was not opened: " & String.Join(" / ", Messages))
     End Function
 
+    ''' <summary>Types into a box and leaves it, so that its binding writes the text to the row.</summary>
+    Public Sub Type(ByVal box As TextBox, ByVal text As String)
+        Run(Sub()
+                box.Text = text
+                For Each binding As Binding In box.DataBindings
+                    binding.WriteValue()
+                Next
+            End Sub)
+    End Sub
+
     ''' <summary>Raises one of a grid's cell events, such as CellClick, for a row and column.</summary>
     Public Sub CellEvent(ByVal grid As DataGridView, ByVal name As String, ByVal column As Integer, ByVal row As Integer)
         Run(Sub()
@@ -145,6 +158,9 @@ Public Class ProgramRunner
     End Sub
 
     Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        If _current IsNot Me Then
+            Return
+        End If
         If Form Is Nothing Then
             Form = CType(GetType(ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(_app), Form1)
             If Form IsNot Nothing Then
@@ -189,7 +205,9 @@ Public Class ProgramRunner
             End If
             Answer(DialogResult.No)
             Form.BeginInvoke(New Action(AddressOf Form.Close))
-            _thread.Join(10000)
+            If Not _thread.Join(10000) Then
+                Throw New TimeoutException("The program did not close: " & String.Join(" / ", Messages) & " | " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & ":" & f.Visible & ":" & f.IsDisposed)) & " form disposed " & Form.IsDisposed)
+            End If
         End If
         Directory.SetCurrentDirectory(Path.GetTempPath())
         Directory.Delete(Folder, True)

@@ -1,0 +1,66 @@
+Public Class FixedCostAndDiaryTests
+
+    <Fact>
+    Public Sub FixedCostClickedBecomesAnExpenseOfThisMonth()
+        Using program As New ProgramRunner()
+            program.Execute("INSERT INTO 仕訳 (仕訳) VALUES ('住居費');" &
+                            "INSERT INTO 固定費 (固定費, 金額, 仕訳, 支払日, 支払方法) VALUES ('家賃', 50000, '住居費', '25', '口座振替');" &
+                            "INSERT INTO 支出データ (支出日, 支出内容, 金額) VALUES ('" & Date.Today.ToString("yyyy/MM") & "/01(月)', 'パン', 300);")
+            program.Start()
+            Dim form = program.Form
+            Dim fixedCosts = program.Open(Of Form2)(AddressOf form.Button22.PerformClick)
+            program.CellEvent(fixedCosts.固定費DataGridView, "CellClick", 0, 0)
+            program.Run(Sub()
+                            Dim row = form.支出データDataGridView.CurrentRow
+                            Assert.Equal(New Object() {Date.Today.ToString("yyyy/MM/") & "25", "家賃", 50000, "住居費", "口座振替"},
+                                         {row.Cells(1).Value, row.Cells(2).Value, row.Cells(3).Value, row.Cells(4).Value, row.Cells(5).Value})
+                        End Sub)
+            program.Run(AddressOf fixedCosts.Close)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DiaryEntryIsDatedSavedFoundDeletedAndClosingAsksFirst()
+        Using program As New ProgramRunner()
+            program.Start()
+            Dim form = program.Form
+            Dim diary = program.Open(Of Form3)(AddressOf form.Button40.PerformClick)
+            Dim day As New Date(2024, 3, 4)
+            program.Run(Sub()
+                            diary.新規追加Button.PerformClick()
+                            diary.DateTimePicker1.Value = day
+                        End Sub)
+            program.Type(diary.日記日付TextBox, diary.日記日付TextBox.Text)
+            program.Type(diary.日記TextBox, "晴れ")
+            program.Run(AddressOf diary.保存Button.PerformClick)
+            Assert.Equal({"晴れ"}, program.Query("SELECT 日記 FROM 日記 WHERE 日記日付 = '2024/03/04(月)'"))
+
+            program.Answer("2024/03")
+            program.Run(AddressOf diary.検索Button.PerformClick)
+            Assert.Equal(1, diary.日記BindingSource.Count)
+            program.Answer("2024/04")
+            program.Run(AddressOf diary.検索Button.PerformClick)
+            Assert.Equal(0, diary.日記BindingSource.Count)
+            program.Run(AddressOf diary.解除Button.PerformClick)
+            Assert.Equal(1, diary.日記BindingSource.Count)
+
+            program.Answer(DialogResult.Yes)
+            program.Run(Sub()
+                            diary.削除Button.PerformClick()
+                            diary.保存Button.PerformClick()
+                        End Sub)
+            Assert.Empty(program.Query("SELECT 日記 FROM 日記"))
+
+            program.Answer(DialogResult.No)
+            program.Run(AddressOf diary.新規追加Button.PerformClick)
+            program.Type(diary.日記TextBox, "雨")
+            program.Run(AddressOf diary.Close)
+            Assert.True(diary.Visible)
+            Assert.Equal("未保存のデータがあります。保存せずに終了しますか?", program.Messages.Last())
+            program.Answer(DialogResult.Yes)
+            program.Run(AddressOf diary.Close)
+            Assert.False(diary.Visible)
+        End Using
+    End Sub
+
+End Class
