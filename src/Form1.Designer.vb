@@ -214,6 +214,7 @@ Partial Class Form1
         Me.PrintDocument2 = New System.Drawing.Printing.PrintDocument()
         Me.PrintDocument3 = New System.Drawing.Printing.PrintDocument()
         Me.PrintDocument4 = New System.Drawing.Printing.PrintDocument()
+        Me.PrintDocument3.DefaultPageSettings.Landscape = True
         CType(Me.支出BindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.支出データDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.支出DataGridView, System.ComponentModel.ISupportInitialize).BeginInit()

@@ -222,4 +222,145 @@ Partial Public Class Form1
         GroupBox3.Visible = True
     End Sub
 
+#Region "印刷"
+
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
+        TextBox56.Text = InputBox("印刷する年月を2007/03のように入力してください", "印刷")
+        PrintWithDialog(PrintDocument1)
+    End Sub
+
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
+        TextBox57.Text = InputBox("印刷する年月を2007/03のように入力してください", "印刷")
+        PrintWithDialog(PrintDocument2)
+    End Sub
+
+    ' The summaries are filled first, so the print shows the year in TextBox3 and the years since the
+    ' trial's start.
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
+        Button27_Click(sender, e)
+        PrintWithDialog(PrintDocument3)
+    End Sub
+
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
+        Button32_Click(sender, e)
+        PrintWithDialog(PrintDocument4)
+    End Sub
+
+    ' A PrintDialog chooses the printer, as in Form3; nothing is printed when it is cancelled.
+    Private Sub PrintWithDialog(ByVal document As System.Drawing.Printing.PrintDocument)
+        Dim dlg As New PrintDialog
+        dlg.Document = document
+        If dlg.ShowDialog() = DialogResult.OK Then
+            document.Print()
+        End If
+    End Sub
+
+    ' Every print starts from the first row and page 1.
+    Private Sub PrintDocument_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint, PrintDocument2.BeginPrint, PrintDocument3.BeginPrint, PrintDocument4.BeginPrint
+        rnum = 0
+        CurrentPage = 0
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        支出データBindingSource.Filter = "支出日 Like '" & TextBox56.Text.Replace("'", "''") & "%'"
+        PrintList(e, TextBox56.Text & " 支出データ", 支出データDataGridView, {"日付", "支出内容", "金額", "仕訳", "支払方法"}, {1, 2, 3, 4, 5})
+    End Sub
+
+    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
+        収入データBindingSource.Filter = "収入日 Like '" & TextBox57.Text.Replace("'", "''") & "%'"
+        PrintList(e, TextBox57.Text & " 収入データ", 収入データDataGridView, {"日付", "収入種類", "金額", "備考"}, {0, 1, 2, 3})
+    End Sub
+
+    ''' <summary>
+    ''' Draws the listed cells of a grid's rows from rnum on, 28 rows a page, in columns 32 mm apart;
+    ''' 金額 is right-aligned in its column.
+    ''' </summary>
+    Private Sub PrintList(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal title As String, ByVal grid As DataGridView, ByVal headers() As String, ByVal cells() As Integer)
+        Dim Font12 As New Font("MS ゴシック", 12)
+        Dim Font10 As New Font("MS ゴシック", 10)
+        Dim Font8 As New Font("MS ゴシック", 8)
+        Dim myGraph As Graphics = e.Graphics
+        Dim right As New StringFormat With {.Alignment = StringAlignment.Far}
+        myGraph.PageUnit = GraphicsUnit.Millimeter
+
+        myGraph.DrawString(title, Font12, Brushes.Black, 90, 35)
+        For i As Integer = 0 To headers.Length - 1
+            myGraph.DrawString(headers(i), Font10, Brushes.Black, 30 + i * 32, 50)
+        Next
+        myGraph.DrawLine(New Pen(Color.Black, 0.3), 30, 55, 198, 55)
+
+        Dim height As Integer = CInt(Font8.Height * 0.5)
+        Dim CCount As Integer = 0
+        Do Until rnum = grid.RowCount
+            If CCount >= 28 Then
+                e.HasMorePages = True
+                Exit Do
+            End If
+            Dim y As Integer = 60 + CCount * height
+            For i As Integer = 0 To headers.Length - 1
+                Dim text As String = CStr(grid.Rows(rnum).Cells(cells(i)).FormattedValue)
+                If headers(i) = "金額" Then
+                    myGraph.DrawString(text, Font8, Brushes.Black, New RectangleF(30 + i * 32, y, 28, height), right)
+                Else
+                    myGraph.DrawString(text, Font8, Brushes.Black, 31 + i * 32, y)
+                End If
+            Next
+            rnum += 1
+            CCount += 1
+        Loop
+
+        CurrentPage += 1
+        myGraph.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)
+    End Sub
+
+    ''' <summary>
+    ''' The monthly summary as Button27 fills it, on a landscape page: the 収入 row, then the 仕訳 rows
+    ''' from rnum on, 28 a page, and after the last of them the monthly balances and the year's.
+    ''' </summary>
+    Private Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
+        Dim Font12 As New Font("MS ゴシック", 12)
+        Dim Font10 As New Font("MS ゴシック", 10)
+        Dim Font8 As New Font("MS ゴシック", 8)
+        Dim myGraph As Graphics = e.Graphics
+        myGraph.PageUnit = GraphicsUnit.Millimeter
+        Dim height As Integer = CInt(Font8.Height * 0.5)
+
+        ' Column 0 is the label at 15 mm; columns 1 to 13 (the months and the year) are amounts
+        ' right-aligned in 19 mm columns from 40 mm on.
+        Dim drawRow = Sub(y As Single, font As Font, texts() As String)
+                          myGraph.DrawString(texts(0), font, Brushes.Black, 15, y)
+                          For c As Integer = 1 To 13
+                              myGraph.DrawString(texts(c), font, Brushes.Black, New RectangleF(40 + (c - 1) * 19, y, 18, height * 2), New StringFormat With {.Alignment = StringAlignment.Far})
+                          Next
+                      End Sub
+        Dim cellTexts = Function(row As DataGridViewRow) Enumerable.Range(0, 14).Select(Function(c) Format(row.Cells(c).Value, "#,##0")).ToArray()
+
+        myGraph.DrawString(TextBox3.Text & "年 月別集計", Font12, Brushes.Black, 120, 15)
+        drawRow(30, Font10, {"仕訳", "1月", "2月", "3月", "4月", "5月", "6月", "7月", "8月", "9月", "10月", "11月", "12月", "年計"})
+        myGraph.DrawLine(New Pen(Color.Black, 0.3), 15, 36, 287, 36)
+        drawRow(40, Font8, cellTexts(収入データDataGridView1.Rows(0)))
+        myGraph.DrawLine(New Pen(Color.Black, 0.3), 15, 47, 287, 47)
+
+        Dim CCount As Integer = 0
+        Do Until rnum = 仕訳DataGridView1.RowCount
+            If CCount >= 28 Then
+                e.HasMorePages = True
+                Exit Do
+            End If
+            drawRow(50 + CCount * height, Font8, cellTexts(仕訳DataGridView1.Rows(rnum)))
+            rnum += 1
+            CCount += 1
+        Loop
+        If Not e.HasMorePages Then
+            Dim y As Integer = 52 + CCount * height
+            myGraph.DrawLine(New Pen(Color.Black, 0.3), 15, y, 287, y)
+            drawRow(y + 2, Font8, New String() {"収支"}.Concat({TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15, TextBox16, TextBox28}.Select(Function(t) t.Text)).ToArray())
+        End If
+
+        CurrentPage += 1
+        myGraph.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 270, 8)
+    End Sub
+
+#End Region
+
 End Class

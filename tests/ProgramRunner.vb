@@ -177,6 +177,8 @@ Public Class ProgramRunner
                     Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
                 Case "Form"
                     Messages.Add(box.Controls.OfType(Of Label)().First().Text)
+                Case "DialogForm"
+                    Messages.Add(box.Text)
                 Case "ThreadExceptionDialog"
                     Messages.Add(String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
                 Case Else
