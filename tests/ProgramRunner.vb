@@ -21,6 +21,7 @@ Public Class ProgramRunner
     Private ReadOnly _shown As New ManualResetEvent(False)
     Private _thread As Thread
     Private _app As My.MyApplication
+    Private _opening As IAsyncResult
     ' Only the runner of the test that runs answers boxes, should an earlier program still be open.
     Private Shared _current As ProgramRunner
 
@@ -127,7 +128,7 @@ Public Class ProgramRunner
 
     ''' <summary>Clicks something that opens a window, without waiting for it to close, and gives the window.</summary>
     Public Function Open(Of T As Form)(ByVal click As Action) As T
-        Form.BeginInvoke(click)
+        _opening = Form.BeginInvoke(click)
         For waited As Integer = 0 To 10000 Step 50
             Dim window As T = Nothing
             Run(Sub() window = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible))
@@ -199,6 +200,9 @@ Public Class ProgramRunner
 
     ''' <summary>Closes the program if it still runs, leaving unsaved rows and taking no backup.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
+        If _opening IsNot Nothing Then
+            Form.EndInvoke(_opening)
+        End If
         If _thread IsNot Nothing AndAlso _thread.IsAlive AndAlso Form.IsHandleCreated Then
             Dim unsaved As Boolean
             Run(Sub() unsaved = Form.誰でも家計簿DataSet.HasChanges())
@@ -208,7 +212,7 @@ Public Class ProgramRunner
             Answer(DialogResult.No)
             Form.BeginInvoke(New Action(AddressOf Form.Close))
             If Not _thread.Join(10000) Then
-                Throw New TimeoutException("The program did not close: " & String.Join(" / ", Messages) & " | " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & ":" & f.Visible & ":" & f.IsDisposed)) & " form disposed " & Form.IsDisposed)
+                Throw New TimeoutException("The program did not close: " & String.Join(" / ", Messages))
             End If
         End If
         Directory.SetCurrentDirectory(Path.GetTempPath())
