@@ -24,6 +24,33 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle8 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle9 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle10 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle14 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle15 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle16 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle17 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle18 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle19 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle20 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle21 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle22 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle23 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle24 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle25 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle26 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle27 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle28 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.支出BindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.ファイルToolStripDropDownButton = New System.Windows.Forms.ToolStripDropDownButton()
         Me.バックアップと復元ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -680,6 +707,8 @@ Partial Class Form1
         'DataGridViewTextBoxColumn7
         '
         Me.DataGridViewTextBoxColumn7.DataPropertyName = "金額"
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle1.Format = "N0"
         Me.DataGridViewTextBoxColumn7.DefaultCellStyle = DataGridViewCellStyle1
         Me.DataGridViewTextBoxColumn7.HeaderText = "金額"
         Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
@@ -887,7 +916,9 @@ Partial Class Form1
         'DataGridViewTextBoxColumn26
         '
         Me.DataGridViewTextBoxColumn26.DataPropertyName = "金額"
-        Me.DataGridViewTextBoxColumn26.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle2.Format = "N0"
+        Me.DataGridViewTextBoxColumn26.DefaultCellStyle = DataGridViewCellStyle2
         Me.DataGridViewTextBoxColumn26.HeaderText = "金額"
         Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
         Me.DataGridViewTextBoxColumn26.Width = 80
@@ -958,78 +989,91 @@ Partial Class Form1
         Me.TextBox30.Location = New System.Drawing.Point(126, 40)
         Me.TextBox30.Name = "TextBox30"
         Me.TextBox30.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox30.Visible = False
         '
         'TextBox31
         '
         Me.TextBox31.Location = New System.Drawing.Point(186, 40)
         Me.TextBox31.Name = "TextBox31"
         Me.TextBox31.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox31.Visible = False
         '
         'TextBox32
         '
         Me.TextBox32.Location = New System.Drawing.Point(246, 40)
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox32.Visible = False
         '
         'TextBox33
         '
         Me.TextBox33.Location = New System.Drawing.Point(306, 40)
         Me.TextBox33.Name = "TextBox33"
         Me.TextBox33.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox33.Visible = False
         '
         'TextBox34
         '
         Me.TextBox34.Location = New System.Drawing.Point(366, 40)
         Me.TextBox34.Name = "TextBox34"
         Me.TextBox34.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox34.Visible = False
         '
         'TextBox35
         '
         Me.TextBox35.Location = New System.Drawing.Point(426, 40)
         Me.TextBox35.Name = "TextBox35"
         Me.TextBox35.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox35.Visible = False
         '
         'TextBox36
         '
         Me.TextBox36.Location = New System.Drawing.Point(486, 40)
         Me.TextBox36.Name = "TextBox36"
         Me.TextBox36.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox36.Visible = False
         '
         'TextBox37
         '
         Me.TextBox37.Location = New System.Drawing.Point(546, 40)
         Me.TextBox37.Name = "TextBox37"
         Me.TextBox37.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox37.Visible = False
         '
         'TextBox38
         '
         Me.TextBox38.Location = New System.Drawing.Point(606, 40)
         Me.TextBox38.Name = "TextBox38"
         Me.TextBox38.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox38.Visible = False
         '
         'TextBox39
         '
         Me.TextBox39.Location = New System.Drawing.Point(666, 40)
         Me.TextBox39.Name = "TextBox39"
         Me.TextBox39.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox39.Visible = False
         '
         'TextBox40
         '
         Me.TextBox40.Location = New System.Drawing.Point(726, 40)
         Me.TextBox40.Name = "TextBox40"
         Me.TextBox40.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox40.Visible = False
         '
         'TextBox41
         '
         Me.TextBox41.Location = New System.Drawing.Point(786, 40)
         Me.TextBox41.Name = "TextBox41"
         Me.TextBox41.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox41.Visible = False
         '
         'TextBox42
         '
         Me.TextBox42.Location = New System.Drawing.Point(846, 40)
         Me.TextBox42.Name = "TextBox42"
         Me.TextBox42.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox42.Visible = False
         '
         '収入データDataGridView1
         '
@@ -1047,7 +1091,6 @@ Partial Class Form1
         'Column14
         '
         Me.Column14.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column14.DefaultCellStyle = DataGridViewCellStyle1
         Me.Column14.HeaderText = ""
         Me.Column14.Name = "Column14"
         Me.Column14.Width = 80
@@ -1055,7 +1098,9 @@ Partial Class Form1
         'Column15
         '
         Me.Column15.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column15.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle16.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle16.Format = "N0"
+        Me.Column15.DefaultCellStyle = DataGridViewCellStyle16
         Me.Column15.HeaderText = "1月"
         Me.Column15.Name = "Column15"
         Me.Column15.Width = 60
@@ -1063,7 +1108,9 @@ Partial Class Form1
         'Column16
         '
         Me.Column16.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column16.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle17.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle17.Format = "N0"
+        Me.Column16.DefaultCellStyle = DataGridViewCellStyle17
         Me.Column16.HeaderText = "2月"
         Me.Column16.Name = "Column16"
         Me.Column16.Width = 60
@@ -1071,7 +1118,9 @@ Partial Class Form1
         'Column17
         '
         Me.Column17.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column17.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle18.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle18.Format = "N0"
+        Me.Column17.DefaultCellStyle = DataGridViewCellStyle18
         Me.Column17.HeaderText = "3月"
         Me.Column17.Name = "Column17"
         Me.Column17.Width = 60
@@ -1079,7 +1128,9 @@ Partial Class Form1
         'Column18
         '
         Me.Column18.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column18.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle19.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle19.Format = "N0"
+        Me.Column18.DefaultCellStyle = DataGridViewCellStyle19
         Me.Column18.HeaderText = "4月"
         Me.Column18.Name = "Column18"
         Me.Column18.Width = 60
@@ -1087,7 +1138,9 @@ Partial Class Form1
         'Column19
         '
         Me.Column19.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column19.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle20.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle20.Format = "N0"
+        Me.Column19.DefaultCellStyle = DataGridViewCellStyle20
         Me.Column19.HeaderText = "5月"
         Me.Column19.Name = "Column19"
         Me.Column19.Width = 60
@@ -1095,7 +1148,9 @@ Partial Class Form1
         'Column20
         '
         Me.Column20.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column20.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle21.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle21.Format = "N0"
+        Me.Column20.DefaultCellStyle = DataGridViewCellStyle21
         Me.Column20.HeaderText = "6月"
         Me.Column20.Name = "Column20"
         Me.Column20.Width = 60
@@ -1103,7 +1158,9 @@ Partial Class Form1
         'Column21
         '
         Me.Column21.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column21.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle22.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle22.Format = "N0"
+        Me.Column21.DefaultCellStyle = DataGridViewCellStyle22
         Me.Column21.HeaderText = "7月"
         Me.Column21.Name = "Column21"
         Me.Column21.Width = 60
@@ -1111,7 +1168,9 @@ Partial Class Form1
         'Column22
         '
         Me.Column22.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column22.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle23.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle23.Format = "N0"
+        Me.Column22.DefaultCellStyle = DataGridViewCellStyle23
         Me.Column22.HeaderText = "8月"
         Me.Column22.Name = "Column22"
         Me.Column22.Width = 60
@@ -1119,7 +1178,9 @@ Partial Class Form1
         'Column23
         '
         Me.Column23.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column23.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle24.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle24.Format = "N0"
+        Me.Column23.DefaultCellStyle = DataGridViewCellStyle24
         Me.Column23.HeaderText = "9月"
         Me.Column23.Name = "Column23"
         Me.Column23.Width = 60
@@ -1127,7 +1188,9 @@ Partial Class Form1
         'Column24
         '
         Me.Column24.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column24.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle25.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle25.Format = "N0"
+        Me.Column24.DefaultCellStyle = DataGridViewCellStyle25
         Me.Column24.HeaderText = "10月"
         Me.Column24.Name = "Column24"
         Me.Column24.Width = 60
@@ -1135,7 +1198,9 @@ Partial Class Form1
         'Column25
         '
         Me.Column25.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column25.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle26.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle26.Format = "N0"
+        Me.Column25.DefaultCellStyle = DataGridViewCellStyle26
         Me.Column25.HeaderText = "11月"
         Me.Column25.Name = "Column25"
         Me.Column25.Width = 60
@@ -1143,7 +1208,9 @@ Partial Class Form1
         'Column26
         '
         Me.Column26.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column26.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle27.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle27.Format = "N0"
+        Me.Column26.DefaultCellStyle = DataGridViewCellStyle27
         Me.Column26.HeaderText = "12月"
         Me.Column26.Name = "Column26"
         Me.Column26.Width = 60
@@ -1151,7 +1218,9 @@ Partial Class Form1
         'Column27
         '
         Me.Column27.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column27.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle28.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle28.Format = "N0"
+        Me.Column27.DefaultCellStyle = DataGridViewCellStyle28
         Me.Column27.HeaderText = "年計"
         Me.Column27.Name = "Column27"
         Me.Column27.Width = 60
@@ -1175,78 +1244,91 @@ Partial Class Form1
         Me.TextBox43.Location = New System.Drawing.Point(126, 136)
         Me.TextBox43.Name = "TextBox43"
         Me.TextBox43.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox43.Visible = False
         '
         'TextBox44
         '
         Me.TextBox44.Location = New System.Drawing.Point(186, 136)
         Me.TextBox44.Name = "TextBox44"
         Me.TextBox44.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox44.Visible = False
         '
         'TextBox45
         '
         Me.TextBox45.Location = New System.Drawing.Point(246, 136)
         Me.TextBox45.Name = "TextBox45"
         Me.TextBox45.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox45.Visible = False
         '
         'TextBox46
         '
         Me.TextBox46.Location = New System.Drawing.Point(306, 136)
         Me.TextBox46.Name = "TextBox46"
         Me.TextBox46.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox46.Visible = False
         '
         'TextBox47
         '
         Me.TextBox47.Location = New System.Drawing.Point(366, 136)
         Me.TextBox47.Name = "TextBox47"
         Me.TextBox47.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox47.Visible = False
         '
         'TextBox48
         '
         Me.TextBox48.Location = New System.Drawing.Point(426, 136)
         Me.TextBox48.Name = "TextBox48"
         Me.TextBox48.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox48.Visible = False
         '
         'TextBox49
         '
         Me.TextBox49.Location = New System.Drawing.Point(486, 136)
         Me.TextBox49.Name = "TextBox49"
         Me.TextBox49.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox49.Visible = False
         '
         'TextBox50
         '
         Me.TextBox50.Location = New System.Drawing.Point(546, 136)
         Me.TextBox50.Name = "TextBox50"
         Me.TextBox50.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox50.Visible = False
         '
         'TextBox51
         '
         Me.TextBox51.Location = New System.Drawing.Point(606, 136)
         Me.TextBox51.Name = "TextBox51"
         Me.TextBox51.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox51.Visible = False
         '
         'TextBox52
         '
         Me.TextBox52.Location = New System.Drawing.Point(666, 136)
         Me.TextBox52.Name = "TextBox52"
         Me.TextBox52.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox52.Visible = False
         '
         'TextBox53
         '
         Me.TextBox53.Location = New System.Drawing.Point(726, 136)
         Me.TextBox53.Name = "TextBox53"
         Me.TextBox53.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox53.Visible = False
         '
         'TextBox54
         '
         Me.TextBox54.Location = New System.Drawing.Point(786, 136)
         Me.TextBox54.Name = "TextBox54"
         Me.TextBox54.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox54.Visible = False
         '
         'TextBox55
         '
         Me.TextBox55.Location = New System.Drawing.Point(846, 136)
         Me.TextBox55.Name = "TextBox55"
         Me.TextBox55.Size = New System.Drawing.Size(60, 19)
+        Me.TextBox55.Visible = False
         '
         '仕訳DataGridView1
         '
@@ -1271,7 +1353,9 @@ Partial Class Form1
         'Column1
         '
         Me.Column1.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column1.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle3.Format = "N0"
+        Me.Column1.DefaultCellStyle = DataGridViewCellStyle3
         Me.Column1.HeaderText = "1月"
         Me.Column1.Name = "Column1"
         Me.Column1.Width = 60
@@ -1279,7 +1363,9 @@ Partial Class Form1
         'Column2
         '
         Me.Column2.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column2.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle4.Format = "N0"
+        Me.Column2.DefaultCellStyle = DataGridViewCellStyle4
         Me.Column2.HeaderText = "2月"
         Me.Column2.Name = "Column2"
         Me.Column2.Width = 60
@@ -1287,7 +1373,9 @@ Partial Class Form1
         'Column3
         '
         Me.Column3.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column3.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle5.Format = "N0"
+        Me.Column3.DefaultCellStyle = DataGridViewCellStyle5
         Me.Column3.HeaderText = "3月"
         Me.Column3.Name = "Column3"
         Me.Column3.Width = 60
@@ -1295,7 +1383,9 @@ Partial Class Form1
         'Column4
         '
         Me.Column4.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column4.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle6.Format = "N0"
+        Me.Column4.DefaultCellStyle = DataGridViewCellStyle6
         Me.Column4.HeaderText = "4月"
         Me.Column4.Name = "Column4"
         Me.Column4.Width = 60
@@ -1303,7 +1393,9 @@ Partial Class Form1
         'Column5
         '
         Me.Column5.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column5.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle7.Format = "N0"
+        Me.Column5.DefaultCellStyle = DataGridViewCellStyle7
         Me.Column5.HeaderText = "5月"
         Me.Column5.Name = "Column5"
         Me.Column5.Width = 60
@@ -1311,7 +1403,9 @@ Partial Class Form1
         'Column6
         '
         Me.Column6.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column6.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle8.Format = "N0"
+        Me.Column6.DefaultCellStyle = DataGridViewCellStyle8
         Me.Column6.HeaderText = "6月"
         Me.Column6.Name = "Column6"
         Me.Column6.Width = 60
@@ -1319,7 +1413,9 @@ Partial Class Form1
         'Column7
         '
         Me.Column7.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column7.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle9.Format = "N0"
+        Me.Column7.DefaultCellStyle = DataGridViewCellStyle9
         Me.Column7.HeaderText = "7月"
         Me.Column7.Name = "Column7"
         Me.Column7.Width = 60
@@ -1327,7 +1423,9 @@ Partial Class Form1
         'Column8
         '
         Me.Column8.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column8.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle10.Format = "N0"
+        Me.Column8.DefaultCellStyle = DataGridViewCellStyle10
         Me.Column8.HeaderText = "8月"
         Me.Column8.Name = "Column8"
         Me.Column8.Width = 60
@@ -1335,7 +1433,9 @@ Partial Class Form1
         'Column9
         '
         Me.Column9.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column9.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle11.Format = "N0"
+        Me.Column9.DefaultCellStyle = DataGridViewCellStyle11
         Me.Column9.HeaderText = "9月"
         Me.Column9.Name = "Column9"
         Me.Column9.Width = 60
@@ -1343,7 +1443,9 @@ Partial Class Form1
         'Column10
         '
         Me.Column10.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column10.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle12.Format = "N0"
+        Me.Column10.DefaultCellStyle = DataGridViewCellStyle12
         Me.Column10.HeaderText = "10月"
         Me.Column10.Name = "Column10"
         Me.Column10.Width = 60
@@ -1351,7 +1453,9 @@ Partial Class Form1
         'Column11
         '
         Me.Column11.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column11.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle13.Format = "N0"
+        Me.Column11.DefaultCellStyle = DataGridViewCellStyle13
         Me.Column11.HeaderText = "11月"
         Me.Column11.Name = "Column11"
         Me.Column11.Width = 60
@@ -1359,7 +1463,9 @@ Partial Class Form1
         'Column12
         '
         Me.Column12.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column12.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle14.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle14.Format = "N0"
+        Me.Column12.DefaultCellStyle = DataGridViewCellStyle14
         Me.Column12.HeaderText = "12月"
         Me.Column12.Name = "Column12"
         Me.Column12.Width = 60
@@ -1367,7 +1473,9 @@ Partial Class Form1
         'Column13
         '
         Me.Column13.CellTemplate = New 誰でも家計簿.空行DataGridViewCell()
-        Me.Column13.DefaultCellStyle = DataGridViewCellStyle1
+        DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle15.Format = "N0"
+        Me.Column13.DefaultCellStyle = DataGridViewCellStyle15
         Me.Column13.HeaderText = "年計"
         Me.Column13.Name = "Column13"
         Me.Column13.Width = 60
@@ -1719,11 +1827,6 @@ Partial Class Form1
         Me.Button17.Size = New System.Drawing.Size(75, 23)
         Me.Button17.Text = "解除"
         Me.Button17.UseVisualStyleBackColor = True
-        '
-        'DataGridViewCellStyle1
-        '
-        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        DataGridViewCellStyle1.Format = "N0"
         '
         '誰でも家計簿DataSet
         '

@@ -333,7 +333,7 @@ Partial Public Class Form1
                               myGraph.DrawString(texts(c), font, Brushes.Black, New RectangleF(40 + (c - 1) * 19, y, 18, height * 2), New StringFormat With {.Alignment = StringAlignment.Far})
                           Next
                       End Sub
-        Dim cellTexts = Function(row As DataGridViewRow) Enumerable.Range(0, 14).Select(Function(c) Format(row.Cells(c).Value, "#,##0")).ToArray()
+        Dim cellTexts = Function(row As DataGridViewRow) Enumerable.Range(0, 14).Select(Function(c) String.Format("{0:#,##0}", row.Cells(c).Value)).ToArray()
 
         myGraph.DrawString(TextBox3.Text & "年 月別集計", Font12, Brushes.Black, 120, 15)
         drawRow(30, Font10, {"仕訳", "1月", "2月", "3月", "4月", "5月", "6月", "7月", "8月", "9月", "10月", "11月", "12月", "年計"})
