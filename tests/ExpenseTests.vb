@@ -35,4 +35,20 @@ Public Class ExpenseTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AmountThatIsNoNumberShowsTheGridMessage()
+        Using program As New ProgramRunner()
+            program.Execute("INSERT INTO 支出データ (支出日, 支出内容, 金額) VALUES ('" & Date.Today.ToString("yyyy/MM") & "/01(月)', 'パン', 300);")
+            program.Start()
+            Dim grid = program.Form.支出データDataGridView
+            program.Run(Sub()
+                            grid.CurrentCell = grid.Rows(0).Cells(3)
+                            grid.BeginEdit(True)
+                            grid.EditingControl.Text = "三百"
+                            grid.EndEdit()
+                        End Sub)
+            Assert.Contains("仕訳は必須入力です", program.Messages)
+        End Using
+    End Sub
+
 End Class
