@@ -1,6 +1,7 @@
 Public Class ExpenseTests
 
-    Private Shared Function Dated(ByVal day As Date) As String
+    ' A date as the program writes it: the short date and the weekday's first character.
+    Friend Shared Function Dated(ByVal day As Date) As String
         Return day.ToString("yyyy/MM/dd") & "(" & "日月火水木金土".Substring(day.DayOfWeek, 1) & ")"
     End Function
 

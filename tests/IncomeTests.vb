@@ -7,7 +7,6 @@ Public Class IncomeTests
             program.Start()
             Dim form = program.Form
             Dim first As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
-            Dim dated As Func(Of Date, String) = Function(d) d.ToString("yyyy/MM/dd") & "(" & "日月火水木金土".Substring(d.DayOfWeek, 1) & ")"
             program.Run(Sub() form.DateTimePicker1.Value = first)
             program.Click(form.Button30)
             program.Run(Sub()
@@ -15,12 +14,12 @@ Public Class IncomeTests
                             form.収入データDataGridView.CurrentRow.Cells(2).Value = 250000
                         End Sub)
             program.Click(form.Button29)
-            Assert.Equal({dated(first)}, program.Query("SELECT 収入日 FROM 収入データ WHERE 金額 = 250000"))
+            Assert.Equal({ExpenseTests.Dated(first)}, program.Query("SELECT 収入日 FROM 収入データ WHERE 金額 = 250000"))
 
             program.Run(Sub() form.DateTimePicker1.Value = first.AddDays(1))
             program.CellEvent(form.収入データDataGridView, "CellDoubleClick", 1, 0)
             program.Click(form.Button29)
-            Assert.Equal({dated(first.AddDays(1))}, program.Query("SELECT 収入日 FROM 収入データ WHERE 金額 = 250000"))
+            Assert.Equal({ExpenseTests.Dated(first.AddDays(1))}, program.Query("SELECT 収入日 FROM 収入データ WHERE 金額 = 250000"))
 
             program.Answer(DialogResult.Yes)
             program.Click(form.Button28)
