@@ -262,8 +262,8 @@ Partial Public Class Form1
         Dim youbi As Date
 
         支出データBindingSource.AddNew()
-        ' Mono's grid leaves the first row of an empty list without a current cell.
-        支出データDataGridView.CurrentCell = 支出データDataGridView.Rows(支出データBindingSource.Position).Cells(1)
+        ' Mono stays on the row it was on; the new row is the last one.
+        支出データDataGridView.CurrentCell = 支出データDataGridView.Rows(支出データDataGridView.RowCount - 1).Cells(1)
 
         ' AddNew makes the new row current, so CurrentRow below is the row just added. Weekday
         ' with FirstDayOfWeek.Sunday returns 1 for Sunday through 7 for Saturday, and Substring(0,

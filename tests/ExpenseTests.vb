@@ -8,11 +8,12 @@ Public Class ExpenseTests
     <Fact>
     Public Sub ExpenseIsAddedDatedSavedRedatedAndDeleted()
         Using program As New ProgramRunner()
-            program.Execute("INSERT INTO 仕訳 (仕訳) VALUES ('食費');")
+            Dim first As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
+            program.Execute("INSERT INTO 仕訳 (仕訳) VALUES ('食費');" &
+                            "INSERT INTO 支出データ (支出日, 支出内容, 金額, 仕訳) VALUES ('" & Dated(first) & "', '牛乳', 150, '食費');")
             program.Start()
             Dim form = program.Form
-            Dim first As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
-            program.Run(Sub() form.DateTimePicker1.Value = first)
+            program.Run(Sub() form.DateTimePicker1.Value = first.AddDays(1))
             program.Click(form.新規追加Button)
             program.Run(Sub()
                             Dim row = form.支出データDataGridView.CurrentRow
@@ -21,17 +22,17 @@ Public Class ExpenseTests
                             row.Cells(4).Value = "食費"
                         End Sub)
             program.Click(form.保存Button)
-            Assert.Equal({Dated(first)}, program.Query("SELECT 支出日 FROM 支出データ WHERE 支出内容 = 'パン' AND 金額 = 300 AND 仕訳 = '食費'"))
+            Assert.Equal({Dated(first) & " 牛乳 150", Dated(first.AddDays(1)) & " パン 300"}, program.Query("SELECT 支出日 || ' ' || 支出内容 || ' ' || 金額 FROM 支出データ WHERE 仕訳 = '食費' ORDER BY 支出日"))
 
-            program.Run(Sub() form.DateTimePicker1.Value = first.AddDays(1))
-            program.CellEvent(form.支出データDataGridView, "CellDoubleClick", 2, 0)
+            program.Run(Sub() form.DateTimePicker1.Value = first.AddDays(2))
+            program.CellEvent(form.支出データDataGridView, "CellDoubleClick", 2, 1)
             program.Click(form.保存Button)
-            Assert.Equal({Dated(first.AddDays(1))}, program.Query("SELECT 支出日 FROM 支出データ"))
+            Assert.Equal({Dated(first), Dated(first.AddDays(2))}, program.Query("SELECT 支出日 FROM 支出データ ORDER BY 支出日"))
 
             program.Answer(DialogResult.Yes)
             program.Click(form.削除Button)
             program.Click(form.保存Button)
-            Assert.Empty(program.Query("SELECT 支出日 FROM 支出データ"))
+            Assert.Equal({"牛乳"}, program.Query("SELECT 支出内容 FROM 支出データ"))
             Assert.Equal({"保存しました", "保存しました", "選択したデータを削除しますか?", "削除しました、保存してください。", "保存しました"}, program.Messages.Skip(2))
         End Using
     End Sub
