@@ -20,6 +20,7 @@ Public Class FixedCostAndDiaryTests
     <Fact>
     Public Sub DiaryEntryIsDatedSavedFoundDeletedAndClosingAsksFirst()
         Using program As New ProgramRunner()
+            program.Execute("INSERT INTO 日記 (日記日付, 日記) VALUES ('2024/02/01(木)', '雪');")
             program.Start()
             Dim form = program.Form
             Dim diary = program.Open(Of Form3)(AddressOf form.Button40.PerformClick)
@@ -36,18 +37,20 @@ Public Class FixedCostAndDiaryTests
             program.Answer("2024/03")
             program.Run(AddressOf diary.検索Button.PerformClick)
             Assert.Equal(1, diary.日記BindingSource.Count)
+            Assert.Equal({"雪"}, program.Query("SELECT 日記 FROM 日記 WHERE 日記日付 = '2024/02/01(木)'"))
             program.Answer("2024/04")
             program.Run(AddressOf diary.検索Button.PerformClick)
             Assert.Equal(0, diary.日記BindingSource.Count)
             program.Run(AddressOf diary.解除Button.PerformClick)
-            Assert.Equal(1, diary.日記BindingSource.Count)
+            Assert.Equal(2, diary.日記BindingSource.Count)
 
+            program.CellEvent(diary.日記DataGridView, "CellClick", 1, 1)
             program.Answer(DialogResult.Yes)
             program.Run(Sub()
                             diary.削除Button.PerformClick()
                             diary.保存Button.PerformClick()
                         End Sub)
-            Assert.Empty(program.Query("SELECT 日記 FROM 日記"))
+            Assert.Equal({"雪"}, program.Query("SELECT 日記 FROM 日記"))
 
             program.Answer(DialogResult.No)
             program.Run(AddressOf diary.新規追加Button.PerformClick)

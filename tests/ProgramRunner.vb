@@ -128,10 +128,12 @@ Public Class ProgramRunner
 
     ''' <summary>Clicks something that opens a window, without waiting for it to close, and gives the window.</summary>
     Public Function Open(Of T As Form)(ByVal click As Action) As T
+        Dim before As T() = Nothing
+        Run(Sub() before = Application.OpenForms.OfType(Of T)().ToArray())
         _opening = Form.BeginInvoke(click)
         For waited As Integer = 0 To 10000 Step 50
             Dim window As T = Nothing
-            Run(Sub() window = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible))
+            Run(Sub() window = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f)))
             If window IsNot Nothing Then
                 Return window
             End If
