@@ -1,4 +1,5 @@
 Imports System.Drawing.Printing
+Imports System.IO
 Imports System.Reflection
 
 Public Class PrintTests
@@ -51,6 +52,26 @@ Public Class PrintTests
             program.Run(Sub() program.Form.TextBox3.Text = "2024")
             Assert.Equal({2, 2, 2}, PrintTwice(program, program.Form.Button38, program.Form.PrintDocument3))
             Assert.Equal({2, 2, 2}, PrintTwice(program, program.Form.Button39, program.Form.PrintDocument4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DiaryMonthPrintsOnThePrinter()
+        Using program As New ProgramRunner()
+            program.Execute("INSERT INTO 日記 (日記日付, 日記) VALUES ('2024/03/04(月)', '晴れ');")
+            program.Start()
+            Dim diary = program.Open(Of Form3)(AddressOf program.Form.Button40.PerformClick)
+            Dim printed As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+            Dim before As Integer = If(Directory.Exists(printed), Directory.GetFiles(printed).Length, 0)
+            program.Answer("2024/03", DialogResult.OK)
+            program.Run(AddressOf diary.Button37.PerformClick)
+            Dim waited As Integer = 0
+            While (Not Directory.Exists(printed) OrElse Directory.GetFiles(printed).Length = before) AndAlso waited < 30000
+                Threading.Thread.Sleep(200)
+                waited += 200
+            End While
+            Assert.Equal(before + 1, Directory.GetFiles(printed).Length)
+            Assert.Equal(1, diary.日記BindingSource.Count)
         End Using
     End Sub
 
