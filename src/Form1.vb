@@ -273,14 +273,13 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Draws the listed cells of a grid's rows from rnum on, 28 rows a page, in columns 32 mm apart;
-    ''' 金額 is right-aligned in its column.
+    ''' 金額 ends at the right of its column.
     ''' </summary>
     Private Sub PrintList(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal title As String, ByVal grid As DataGridView, ByVal headers() As String, ByVal cells() As Integer)
         Dim Font12 As New Font("MS ゴシック", 12)
         Dim Font10 As New Font("MS ゴシック", 10)
         Dim Font8 As New Font("MS ゴシック", 8)
         Dim myGraph As Graphics = e.Graphics
-        Dim right As New StringFormat With {.Alignment = StringAlignment.Far}
         myGraph.PageUnit = GraphicsUnit.Millimeter
 
         myGraph.DrawString(title, Font12, Brushes.Black, 90, 35)
@@ -300,7 +299,7 @@ Partial Public Class Form1
             For i As Integer = 0 To headers.Length - 1
                 Dim text As String = CStr(grid.Rows(rnum).Cells(cells(i)).FormattedValue)
                 If headers(i) = "金額" Then
-                    myGraph.DrawString(text, Font8, Brushes.Black, New RectangleF(30 + i * 32, y, 28, height), right)
+                    myGraph.DrawString(text, Font8, Brushes.Black, RightAligned(text, 58 + i * 32), y)
                 Else
                     myGraph.DrawString(text, Font8, Brushes.Black, 31 + i * 32, y)
                 End If
@@ -312,6 +311,12 @@ Partial Public Class Form1
         CurrentPage += 1
         myGraph.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)
     End Sub
+
+    ' The x at which an amount ends at the right edge, reckoned as PrintDocument4 reckons it: 1 mm
+    ' a character and 0.425 mm more a digit.
+    Private Shared Function RightAligned(ByVal text As String, ByVal edge As Single) As Single
+        Return edge - Len(text) - Len(Replace(text, ",", "")) * 0.425
+    End Function
 
     ''' <summary>
     ''' The monthly summary as Button27 fills it, on a landscape page: the 収入 row, then the 仕訳 rows
@@ -326,11 +331,11 @@ Partial Public Class Form1
         Dim height As Integer = CInt(Font8.Height * 0.5)
 
         ' Column 0 is the label at 15 mm; columns 1 to 13 (the months and the year) are amounts
-        ' right-aligned in 19 mm columns from 40 mm on.
+        ' right-aligned in 19 mm columns, the first ending at 58 mm.
         Dim drawRow = Sub(y As Single, font As Font, texts() As String)
                           myGraph.DrawString(texts(0), font, Brushes.Black, 15, y)
                           For c As Integer = 1 To 13
-                              myGraph.DrawString(texts(c), font, Brushes.Black, New RectangleF(40 + (c - 1) * 19, y, 18, height * 2), New StringFormat With {.Alignment = StringAlignment.Far})
+                              myGraph.DrawString(texts(c), font, Brushes.Black, RightAligned(texts(c), 58 + (c - 1) * 19), y)
                           Next
                       End Sub
         Dim cellTexts = Function(row As DataGridViewRow) Enumerable.Range(0, 14).Select(Function(c) String.Format("{0:#,##0}", row.Cells(c).Value)).ToArray()
