@@ -262,8 +262,6 @@ Partial Public Class Form1
         Dim youbi As Date
 
         支出データBindingSource.AddNew()
-        ' Mono stays on the row it was on; the new row is the last one.
-        支出データDataGridView.CurrentCell = 支出データDataGridView.Rows(支出データDataGridView.RowCount - 1).Cells(1)
 
         ' AddNew makes the new row current, so CurrentRow below is the row just added. Weekday
         ' with FirstDayOfWeek.Sunday returns 1 for Sunday through 7 for Saturday, and Substring(0,

@@ -463,8 +463,6 @@ Partial Public Class Form1
     Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
 
         収入データBindingSource.AddNew()
-        ' Mono stays on the row it was on; the new row is the last one.
-        収入データDataGridView.CurrentCell = 収入データDataGridView.Rows(収入データDataGridView.RowCount - 1).Cells(0)
 
         Dim dt = DateTimePicker1.Value.Date
 

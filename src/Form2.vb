@@ -28,8 +28,6 @@ Public Class Form2
 
         ' AddNew makes the new row current, so the CurrentRow writes below fill it.
         Form1.支出データBindingSource.AddNew()
-        ' Mono stays on the row it was on; the new row is the last one.
-        Form1.支出データDataGridView.CurrentCell = Form1.支出データDataGridView.Rows(Form1.支出データDataGridView.RowCount - 1).Cells(1)
 
         '最後のクリックの場合行削除
         If i = Form1.支出データDataGridView.RowCount - 1 Then

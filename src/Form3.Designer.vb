@@ -24,7 +24,7 @@ Partial Class Form3
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.日記BindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
-        Me.日記BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.日記BindingSource = New 誰でも家計簿.新規行BindingSource(Me.components)
         Me.誰でも家計簿DataSet = New 誰でも家計簿.誰でも家計簿DataSet()
         Me.日記DataGridView = New 誰でも家計簿.空行DataGridView()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -94,8 +94,6 @@ Public Class Form3
 
     Private Sub 新規追加Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規追加Button.Click
         Me.日記BindingSource.AddNew()
-        ' Mono stays on the row it was on; the new row is the last one.
-        Me.日記BindingSource.Position = Me.日記BindingSource.Count - 1
     End Sub
 
     Private Sub 検索Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 検索Button.Click

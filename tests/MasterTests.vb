@@ -36,13 +36,13 @@ Public Class MasterTests
             program.Click(form.Button34)
             Assert.True(form.GroupBox2.Visible)
             Assert.False(form.GroupBox1.Visible)
-            program.Click(form.Button21)
-            program.Run(Sub()
-                            form.仕訳DataGridView.CurrentCell = form.仕訳DataGridView.Rows(0).Cells(0)
-                            form.仕訳DataGridView.CurrentRow.Cells(0).Value = "住居費"
-                        End Sub)
+            For Each category In {"住居費", "食費"}
+                program.Click(form.Button21)
+                program.Run(Sub() form.仕訳DataGridView.CurrentRow.Cells(0).Value = category)
+            Next
             program.Click(form.Button20)
-            Assert.Equal({"住居費"}, program.Query("SELECT 仕訳 FROM 仕訳"))
+            Assert.Equal({"住居費", "食費"}, program.Query("SELECT 仕訳 FROM 仕訳"))
+            Assert.Equal(form.仕訳BindingSource.Count, form.仕訳DataGridView.RowCount)
 
             program.Click(form.Button35)
             Assert.True(form.GroupBox3.Visible)
@@ -67,7 +67,7 @@ Public Class MasterTests
             program.Answer(DialogResult.Yes)
             program.Click(form.Button19)
             program.Click(form.Button20)
-            Assert.Empty(program.Query("SELECT 仕訳 FROM 仕訳"))
+            Assert.Single(program.Query("SELECT 仕訳 FROM 仕訳"))
         End Using
     End Sub
 
