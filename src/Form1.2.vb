@@ -298,6 +298,9 @@ Partial Public Class Form1
         youbi = DateTimePicker1.Value.Date
 
         支出データDataGridView.CurrentRow.Cells(1).Value = DateTimePicker1.Value.Date & "(" & DateAndTime.WeekdayName(Weekday(youbi, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.System).Substring(0, 1) & ")"
+        ' Mono's double-click leaves the cell's editor open with the old text, which ending the edit
+        ' writes back.
+        支出データDataGridView.RefreshEdit()
 
 
     End Sub

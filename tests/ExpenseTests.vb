@@ -47,9 +47,50 @@ Public Class ExpenseTests
                             grid.CurrentCell = grid.Rows(0).Cells(3)
                             grid.BeginEdit(True)
                             grid.EditingControl.Text = "三百"
-                            grid.EndEdit()
+                            ProgramRunner.PressEnter(grid.EditingControl)
                         End Sub)
-            Assert.Contains("仕訳は必須入力です", program.Messages)
+            Assert.Equal({"仕訳は必須入力です"}, program.Messages.Skip(2))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EnterAfterAnEditInAllDataCommitsAndMovesOn()
+        Using program As New ProgramRunner()
+            Dim first As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
+            program.Execute("INSERT INTO 支出データ (支出日, 支出内容, 金額) VALUES ('" & Dated(first) & "', 'パン', 300), ('" & Dated(first.AddDays(9)) & "', '米', 2000);")
+            program.Start()
+            Dim grid = program.Form.支出データDataGridView
+            program.Click(program.Form.全データButton)
+            program.Run(Sub()
+                            grid.CurrentCell = grid.Rows(0).Cells(1)
+                            grid.BeginEdit(True)
+                            grid.EditingControl.Text = Dated(first.AddDays(20))
+                            ProgramRunner.PressEnter(grid.EditingControl)
+                        End Sub)
+            Assert.Equal({Dated(first.AddDays(9)) & " 米", Dated(first.AddDays(20)) & " パン"}, program.Form.支出データBindingSource.Cast(Of DataRowView)().Select(Function(r) r("支出日") & " " & r("支出内容")))
+            Assert.Equal(1, grid.CurrentCellAddress.Y)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickRedatesOnlyTheRowClickedWhileItsEditorIsOpen()
+        Using program As New ProgramRunner()
+            Dim first As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
+            program.Execute("INSERT INTO 支出データ (支出日, 支出内容, 金額) VALUES ('" & Dated(first.AddMonths(-1)) & "', 'パン', 300), ('" & Dated(first) & "', '米', 2000);")
+            program.Start()
+            Dim form = program.Form
+            Dim grid = form.支出データDataGridView
+            program.Click(form.全データButton)
+            program.Run(Sub()
+                            form.DateTimePicker1.Value = first.AddMonths(-1).AddDays(-1)
+                            grid.CurrentCell = grid.Rows(1).Cells(1)
+                            form.保存Button.PerformClick()
+                            grid.BeginEdit(True)
+                        End Sub)
+            program.CellEvent(grid, "CellDoubleClick", 1, 1)
+            program.Run(Sub() grid.EndEdit())
+            Assert.Equal("米", grid.CurrentRow.Cells(2).Value)
+            Assert.Equal({Dated(first.AddMonths(-1).AddDays(-1)) & " 米", Dated(first.AddMonths(-1)) & " パン"}, form.支出データBindingSource.Cast(Of DataRowView)().Select(Function(r) r("支出日") & " " & r("支出内容")).OrderBy(Function(t) t))
         End Using
     End Sub
 

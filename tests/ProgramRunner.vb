@@ -160,6 +160,12 @@ Public Class ProgramRunner
             End Sub)
     End Sub
 
+    ''' <summary>Sends Enter to the focused part of a control, as a key press reaches it.</summary>
+    Public Shared Sub PressEnter(ByVal control As Control)
+        Dim enter As Message = Message.Create(control.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+        control.PreProcessMessage(enter)
+    End Sub
+
     Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
         If _current IsNot Me Then
             Return
