@@ -29,7 +29,6 @@ Public Class FixedCostAndDiaryTests
                             diary.新規追加Button.PerformClick()
                             diary.DateTimePicker1.Value = day
                         End Sub)
-            program.Type(diary.日記日付TextBox, diary.日記日付TextBox.Text)
             program.Type(diary.日記TextBox, "晴れ")
             program.Run(AddressOf diary.保存Button.PerformClick)
             Assert.Equal({"晴れ"}, program.Query("SELECT 日記 FROM 日記 WHERE 日記日付 = '2024/03/04(月)'"))
@@ -53,14 +52,29 @@ Public Class FixedCostAndDiaryTests
             Assert.Equal({"雪"}, program.Query("SELECT 日記 FROM 日記"))
 
             program.Answer(DialogResult.No)
-            program.Run(AddressOf diary.新規追加Button.PerformClick)
+            program.Run(Sub()
+                            diary.新規追加Button.PerformClick()
+                            diary.DateTimePicker1.Value = day.AddDays(1)
+                        End Sub)
             program.Type(diary.日記TextBox, "雨")
             program.Run(AddressOf diary.Close)
             Assert.True(diary.Visible)
             Assert.Equal("未保存のデータがあります。保存せずに終了しますか?", program.Messages.Last())
-            program.Answer(DialogResult.Yes)
-            program.Run(AddressOf diary.Close)
+
+            program.Answer(DialogResult.No)
+            program.Run(Sub()
+                            diary.保存Button.PerformClick()
+                            diary.ActiveControl = diary.日記TextBox
+                            diary.日記TextBox.Text = "雨のち晴れ"
+                            diary.Close()
+                        End Sub)
+            Assert.Equal("未保存のデータがあります。保存せずに終了しますか?", program.Messages.Last())
+            program.Run(Sub()
+                            diary.保存Button.PerformClick()
+                            diary.Close()
+                        End Sub)
             Assert.False(diary.Visible)
+            Assert.Equal("保存しましました。", program.Messages.Last())
         End Using
     End Sub
 
