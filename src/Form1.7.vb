@@ -12,12 +12,11 @@ Partial Public Class Form1
     ''' is chosen from the current year at print time, not from the data.
     ''' </summary>
     Private Sub PrintDocument4_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument4.PrintPage
-        ' The font sizes are in points because these Font constructors default to
-        ' GraphicsUnit.Point, so they are not affected by the millimetre PageUnit set below.
-        Dim iro As New Font("MS ゴシック", 12) 'フォント
+        ' The font sizes are in points, made into the millimetre units that the page is drawn in.
+        Dim iro As Font = 印刷Font(12) 'フォント
 
-        Dim tekiyou As New Font("MS ゴシック", 10) 'フォント
-        Dim mekk As New Font("MS ゴシック", 8) 'フォント
+        Dim tekiyou As Font = 印刷Font(10) 'フォント
+        Dim mekk As Font = 印刷Font(8) 'フォント
         Dim gothic As Brush = Brushes.Black
         Dim pdform As Graphics = e.Graphics
         'ペンを作成する 
@@ -26,8 +25,8 @@ Partial Public Class Form1
 
         ' From here on every x/y coordinate and the pen widths are in millimetres. This includes
         ' the 0.3 width of SPen, even though the pen was created before this line, because pen
-        ' width is applied in page units when the line is drawn.
-        pdform.PageUnit = GraphicsUnit.Millimeter
+        ' width is applied in world units when the line is drawn.
+        ミリ単位にする(pdform)
         ' Slot 0 holds the label heading, slots 1 to 10 the year headings, and slots 14 and 15 the
         ' section label and title. Slots 11 to 13 and 16 to 20 are never written, so they stay
         ' Nothing.
@@ -118,7 +117,7 @@ Partial Public Class Form1
             ' Font.Height is a pixel value; here half of it, rounded to an Integer, is used
             ' directly as the row pitch in millimetres. With a pitch of 6, for instance, the 28th
             ' row lands at 85 + 27 * 6 = 247 mm.
-            Dim current As Integer = mekk.Height * 0.5 '行間の設定
+            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
             ' At most 28 journal rows go on one page; raise this only together with the pitch, or
             ' the rows run off the bottom of the page.
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
@@ -179,7 +178,7 @@ Partial Public Class Form1
             ' PAGE 1 on the first page. It is raised once per call, so it matches the number of
             ' pages produced.
             CurrentPage += 1
-            Dim fnt As New Font("MS ゴシック", 10)  'フォント
+            Dim fnt As Font = 印刷Font(10)  'フォント
             ' The page number goes in the top right corner, above the title at y=35.
             e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
 
@@ -227,7 +226,7 @@ Partial Public Class Form1
 
 
             Dim sutto1 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = mekk.Height * 0.5 '行間の設定
+            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' The same continuation as in the first branch: carry on from rnum, at most 28 rows,
@@ -277,7 +276,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As New Font("MS ゴシック", 10)  'フォント
+            Dim fnt As Font = 印刷Font(10)  'フォント
             e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 2) Then
@@ -325,7 +324,7 @@ Partial Public Class Form1
 
 
             Dim sutto2 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = mekk.Height * 0.5 '行間の設定
+            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging works exactly as in the earlier branches; only the number of cells
@@ -383,7 +382,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As New Font("MS ゴシック", 10)  'フォント
+            Dim fnt As Font = 印刷Font(10)  'フォント
             e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 3) Then
@@ -440,7 +439,7 @@ Partial Public Class Form1
             pdform.DrawString(koumoku345, mekk, gothic, hidari12, 60)
 
             Dim sutto3 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = mekk.Height * 0.5 '行間の設定
+            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -502,7 +501,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As New Font("MS ゴシック", 10)  'フォント
+            Dim fnt As Font = 印刷Font(10)  'フォント
             e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 4) Then
@@ -566,7 +565,7 @@ Partial Public Class Form1
 
 
             Dim sutto4 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = mekk.Height * 0.5 '行間の設定
+            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -638,7 +637,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As New Font("MS ゴシック", 10)  'フォント
+            Dim fnt As Font = 印刷Font(10)  'フォント
             e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
 
 
@@ -709,7 +708,7 @@ Partial Public Class Form1
             pdform.DrawString(koumoku34567, mekk, gothic, hidari18, 60)
 
             Dim sutto5 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = mekk.Height * 0.5 '行間の設定
+            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -780,7 +779,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As New Font("MS ゴシック", 10)  'フォント
+            Dim fnt As Font = 印刷Font(10)  'フォント
             e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 6) Then
@@ -856,7 +855,7 @@ Partial Public Class Form1
             pdform.DrawString(koumoku345678, mekk, gothic, hidari31, 60)
 
             Dim sutto6 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = mekk.Height * 0.5 '行間の設定
+            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -941,7 +940,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As New Font("MS ゴシック", 10)  'フォント
+            Dim fnt As Font = 印刷Font(10)  'フォント
             e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 7) Then
@@ -1028,7 +1027,7 @@ Partial Public Class Form1
 
 
             Dim sutto7 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = mekk.Height * 0.5 '行間の設定
+            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -1124,7 +1123,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As New Font("MS ゴシック", 10)  'フォント
+            Dim fnt As Font = 印刷Font(10)  'フォント
             e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
 
 
@@ -1222,7 +1221,7 @@ Partial Public Class Form1
 
 
             Dim sutto8 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = mekk.Height * 0.5 '行間の設定
+            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -1325,7 +1324,7 @@ Partial Public Class Form1
             ' The page number is drawn the same way in every branch, so each printed page is
             ' numbered whichever layout was chosen.
             CurrentPage += 1
-            Dim fnt As New Font("MS ゴシック", 10)  'フォント
+            Dim fnt As Font = 印刷Font(10)  'フォント
             e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
 
 

@@ -276,11 +276,11 @@ Partial Public Class Form1
     ''' 金額 ends at the right of its column.
     ''' </summary>
     Private Sub PrintList(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal title As String, ByVal grid As DataGridView, ByVal headers() As String, ByVal cells() As Integer)
-        Dim Font12 As New Font("MS ゴシック", 12)
-        Dim Font10 As New Font("MS ゴシック", 10)
-        Dim Font8 As New Font("MS ゴシック", 8)
+        Dim Font12 As Font = 印刷Font(12)
+        Dim Font10 As Font = 印刷Font(10)
+        Dim Font8 As Font = 印刷Font(8)
         Dim myGraph As Graphics = e.Graphics
-        myGraph.PageUnit = GraphicsUnit.Millimeter
+        ミリ単位にする(myGraph)
 
         myGraph.DrawString(title, Font12, Brushes.Black, 90, 35)
         For i As Integer = 0 To headers.Length - 1
@@ -288,7 +288,7 @@ Partial Public Class Form1
         Next
         myGraph.DrawLine(New Pen(Color.Black, 0.3), 30, 55, 198, 55)
 
-        Dim height As Integer = CInt(Font8.Height * 0.5)
+        Dim height As Integer = CInt(New Font("MS ゴシック", 8).Height * 0.5)
         Dim CCount As Integer = 0
         Do Until rnum = grid.RowCount
             If CCount >= 28 Then
@@ -323,12 +323,12 @@ Partial Public Class Form1
     ''' from rnum on, 28 a page, and after the last of them the monthly balances and the year's.
     ''' </summary>
     Private Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
-        Dim Font12 As New Font("MS ゴシック", 12)
-        Dim Font10 As New Font("MS ゴシック", 10)
-        Dim Font8 As New Font("MS ゴシック", 8)
+        Dim Font12 As Font = 印刷Font(12)
+        Dim Font10 As Font = 印刷Font(10)
+        Dim Font8 As Font = 印刷Font(8)
         Dim myGraph As Graphics = e.Graphics
-        myGraph.PageUnit = GraphicsUnit.Millimeter
-        Dim height As Integer = CInt(Font8.Height * 0.5)
+        ミリ単位にする(myGraph)
+        Dim height As Integer = CInt(New Font("MS ゴシック", 8).Height * 0.5)
 
         ' Column 0 is the label at 15 mm; columns 1 to 13 (the months and the year) are amounts
         ' right-aligned in 19 mm columns, the first ending at 58 mm.

@@ -163,9 +163,9 @@ Public Class Form3
         日記BindingSource.Filter = "日記日付 Like '" & KeyWords.Replace("'", "''") & "%'"
 
         ' フォントオブジェクトを作成
-        Dim Font12 As New Font("MS ゴシック", 12)
-        Dim Font10 As New Font("MS ゴシック", 10)
-        Dim Font8 As New Font("MS ゴシック", 8)
+        Dim Font12 As Font = 印刷Font(12)
+        Dim Font10 As Font = 印刷Font(10)
+        Dim Font8 As Font = 印刷Font(8)
         Dim Brushes As Brush = System.Drawing.Brushes.Black
         ' 用紙にテキストを描画
         Dim myGraph As Graphics = e.Graphics
@@ -173,7 +173,7 @@ Public Class Form3
         Dim myLine As Pen = New Pen(Color.Black, 0.1)
 
         ' 座標の単位をmmに変更する
-        myGraph.PageUnit = GraphicsUnit.Millimeter
+        ミリ単位にする(myGraph)
 
         Dim sdate As String = TextBox1.Text + " 日記データ"
         Dim Header(20) As String
@@ -191,7 +191,7 @@ Public Class Form3
         Dim top As Integer = 60
         ' Font.Height is measured in pixels while the page unit is mm, so half of it is used as
         ' the row step. For example, row 3 is drawn at y = 60 + 3 * height.
-        Dim height As Integer = CInt(Font8.Height * 0.5)
+        Dim height As Integer = CInt(New Font("MS ゴシック", 8).Height * 0.5)
         '印刷する行数を設定
         Dim PNum As Integer = 28
 
@@ -220,7 +220,7 @@ Public Class Form3
         Loop
 
         CurrentPage += 1
-        Dim Font As New Font("MS ゴシック", 10)
+        Dim Font As Font = 印刷Font(10)
         e.Graphics.DrawString("PAGE " & CurrentPage.ToString(), Font, System.Drawing.Brushes.Black, 180, 15)
     End Sub
 
