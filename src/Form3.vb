@@ -112,6 +112,21 @@ Public Class Form3
         日記TextBox.Focus()
     End Sub
 
+    ' Closing validates the active control alone, whose binding writes only changed text, as on
+    ' Windows. Mono's form validates every child, and its bindings write unchanged text into the
+    ' row too, which HasChanges counts.
+    Public Overrides Function ValidateChildren() As Boolean
+        Dim row As DataRowView = CType(日記BindingSource.Current, DataRowView)
+        If ActiveControl IsNot Nothing AndAlso row IsNot Nothing Then
+            For Each binding As Binding In ActiveControl.DataBindings
+                If ActiveControl.Text <> row(binding.BindingMemberInfo.BindingField).ToString() Then
+                    binding.WriteValue()
+                End If
+            Next
+        End If
+        Return True
+    End Function
+
     Private Sub 解除Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 解除Button.Click
         Me.日記BindingSource.RemoveFilter()
     End Sub
