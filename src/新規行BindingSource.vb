@@ -1,7 +1,8 @@
 ''' <summary>
 ''' A binding source for the grids that rows are added to. As on Windows, AddNew makes the new row
-''' current in the source and its grids, where Mono's stays on the row it was on; and the ItemAdded that the DataView raises
-''' again when the new row is committed goes no further, since Mono's grids add a second row for it.
+''' current in the source and its grids, where Mono's stays on the row it was on; and the ItemAdded
+''' that the DataView raises again when the new row is committed goes no further, since Mono's grids
+''' add a second row for it.
 ''' </summary>
 Friend Class 新規行BindingSource
     Inherits System.Windows.Forms.BindingSource
@@ -15,7 +16,7 @@ Friend Class 新規行BindingSource
     Public Overrides Function AddNew() As Object
         AddNew = MyBase.AddNew()
         Position = Count - 1
-        ' Into an empty list, Mono moves to the new row before its grids list it, and they miss the move.
+        ' Into an empty list, Mono moves to the new row before its grids list it; they miss the move.
         If Count = 1 Then
             CurrencyManager.Refresh()
         End If

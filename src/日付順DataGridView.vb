@@ -21,9 +21,11 @@ Friend Class 日付順DataGridView
             If Not EndEdit() Then
                 Return False
             End If
-            ' The committed row may move or leave the filter; the index then stands for another row.
+            ' The committed row may move, or leave the filter and take the row asked for with it.
             source.EndEdit()
-            rowIndex = Math.Min(rowIndex, RowCount - 1)
+            If rowIndex >= RowCount Then
+                Return False
+            End If
         End If
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
     End Function

@@ -69,6 +69,16 @@ Public Class ExpenseTests
                         End Sub)
             Assert.Equal({Dated(first.AddDays(9)) & " 米", Dated(first.AddDays(20)) & " パン"}, program.Form.支出データBindingSource.Cast(Of DataRowView)().Select(Function(r) r("支出日") & " " & r("支出内容")))
             Assert.Equal(1, grid.CurrentCellAddress.Y)
+
+            ' This month's rows: the edited row leaves the filter.
+            program.Click(program.Form.Button13)
+            program.Run(Sub()
+                            grid.CurrentCell = grid.Rows(0).Cells(1)
+                            grid.BeginEdit(True)
+                            grid.EditingControl.Text = Dated(first.AddDays(-1))
+                            ProgramRunner.PressEnter(grid.EditingControl)
+                        End Sub)
+            Assert.Equal({"パン"}, program.Form.支出データBindingSource.Cast(Of DataRowView)().Select(Function(r) r("支出内容")))
         End Using
     End Sub
 
