@@ -54,7 +54,7 @@ Public Class ExpenseTests
     End Sub
 
     <Fact>
-    Public Sub EnterAfterAnEditInAllDataCommitsAndMovesOn()
+    Public Sub EnterAfterADateEditCommitsTheRowInAllDataAndInAMonth()
         Using program As New ProgramRunner()
             Dim first As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
             program.Execute("INSERT INTO 支出データ (支出日, 支出内容, 金額) VALUES ('" & Dated(first) & "', 'パン', 300), ('" & Dated(first.AddDays(9)) & "', '米', 2000);")
@@ -94,6 +94,7 @@ Public Class ExpenseTests
             program.Run(Sub()
                             form.DateTimePicker1.Value = first.AddMonths(-1).AddDays(-1)
                             grid.CurrentCell = grid.Rows(1).Cells(1)
+                            ' Saving ends the row's edit, so the double-click's own edit must hold the row.
                             form.保存Button.PerformClick()
                             grid.BeginEdit(True)
                         End Sub)
