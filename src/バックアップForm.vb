@@ -23,4 +23,12 @@ Public Class バックアップForm
         MessageBox.Show("復元しました")
     End Sub
 
+    ' The window is disposed once closed; the default instance is made anew the next time. Mono
+    ' finalizes a window left undisposed at exit with the message box it owns, which lays it out
+    ' again after its fonts are gone and ends the process with an exception.
+    Public Shadows Function ShowDialog() As DialogResult
+        ShowDialog = MyBase.ShowDialog()
+        Dispose()
+    End Function
+
 End Class
