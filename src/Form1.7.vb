@@ -117,7 +117,7 @@ Partial Public Class Form1
             ' Font.Height is a pixel value; here half of it, rounded to an Integer, is used
             ' directly as the row pitch in millimetres. With a pitch of 6, for instance, the 28th
             ' row lands at 85 + 27 * 6 = 247 mm.
-            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
+            Dim current As Integer = 印刷行間() '行間の設定
             ' At most 28 journal rows go on one page; raise this only together with the pitch, or
             ' the rows run off the bottom of the page.
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
@@ -226,7 +226,7 @@ Partial Public Class Form1
 
 
             Dim sutto1 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
+            Dim current As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' The same continuation as in the first branch: carry on from rnum, at most 28 rows,
@@ -324,7 +324,7 @@ Partial Public Class Form1
 
 
             Dim sutto2 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
+            Dim current As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging works exactly as in the earlier branches; only the number of cells
@@ -439,7 +439,7 @@ Partial Public Class Form1
             pdform.DrawString(koumoku345, mekk, gothic, hidari12, 60)
 
             Dim sutto3 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
+            Dim current As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -565,7 +565,7 @@ Partial Public Class Form1
 
 
             Dim sutto4 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
+            Dim current As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -708,7 +708,7 @@ Partial Public Class Form1
             pdform.DrawString(koumoku34567, mekk, gothic, hidari18, 60)
 
             Dim sutto5 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
+            Dim current As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -855,7 +855,7 @@ Partial Public Class Form1
             pdform.DrawString(koumoku345678, mekk, gothic, hidari31, 60)
 
             Dim sutto6 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
+            Dim current As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -1027,7 +1027,7 @@ Partial Public Class Form1
 
 
             Dim sutto7 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
+            Dim current As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -1221,7 +1221,7 @@ Partial Public Class Form1
 
 
             Dim sutto8 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = New Font("MS ゴシック", 8).Height * 0.5 '行間の設定
+            Dim current As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.

@@ -288,7 +288,7 @@ Partial Public Class Form1
         Next
         myGraph.DrawLine(New Pen(Color.Black, 0.3), 30, 55, 198, 55)
 
-        Dim height As Integer = CInt(New Font("MS ゴシック", 8).Height * 0.5)
+        Dim height As Integer = 印刷行間()
         Dim CCount As Integer = 0
         Do Until rnum = grid.RowCount
             If CCount >= 28 Then
@@ -328,7 +328,7 @@ Partial Public Class Form1
         Dim Font8 As Font = 印刷Font(8)
         Dim myGraph As Graphics = e.Graphics
         ミリ単位にする(myGraph)
-        Dim height As Integer = CInt(New Font("MS ゴシック", 8).Height * 0.5)
+        Dim height As Integer = 印刷行間()
 
         ' Column 0 is the label at 15 mm; columns 1 to 13 (the months and the year) are amounts
         ' right-aligned in 19 mm columns, the first ending at 58 mm.

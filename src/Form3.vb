@@ -206,7 +206,7 @@ Public Class Form3
         Dim top As Integer = 60
         ' Font.Height is measured in pixels while the page unit is mm, so half of it is used as
         ' the row step. For example, row 3 is drawn at y = 60 + 3 * height.
-        Dim height As Integer = CInt(New Font("MS ゴシック", 8).Height * 0.5)
+        Dim height As Integer = 印刷行間()
         '印刷する行数を設定
         Dim PNum As Integer = 28
 

@@ -15,4 +15,9 @@ Friend Module ミリ印刷
         Return New Font("MS ゴシック", points * 25.4F / 72.0F, GraphicsUnit.World)
     End Function
 
+    ' The row pitch in millimetres stays half the pixel height of the 8-point font, as before.
+    Friend Function 印刷行間() As Integer
+        Return New Font("MS ゴシック", 8).Height * 0.5
+    End Function
+
 End Module
