@@ -253,9 +253,13 @@ Partial Public Class Form1
         Dim selecttext As String
 
         ' The third column of the selected 支出データ row becomes a partial-match filter on
-        ' 支出BindingSource, which is a different list from this grid. A row must be selected.
-        ' Single quotes are doubled so the text cannot close the string literal.
-        selecttext = 支出データDataGridView.CurrentRow.Cells(2).Value
+        ' 支出BindingSource, which is a different list from this grid. With no row selected nothing
+        ' changes, and an empty cell matches every item. Single quotes are doubled so the text
+        ' cannot close the string literal.
+        If 支出データDataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
+        selecttext = 支出データDataGridView.CurrentRow.Cells(2).Value.ToString()
 
         支出BindingSource.Filter = "支出内容 Like '%" + Replace(selecttext, "'", "''") + "%'"
 
