@@ -80,8 +80,9 @@ Partial Public Class Form1
                             Me.Dispose()
                     End Select
                 Case DialogResult.No
-                    ' Cancelling the close keeps the form and its pending changes.
+                    ' Cancelling the close keeps the form and its pending changes, and deletes nothing.
                     e.Cancel = True
+                    Exit Sub
             End Select
         End If
         If Not NewDataF Then

@@ -22,8 +22,9 @@ Public Class Form3
                     Me.日記BindingSource.RemoveSort()
                     Me.誰でも家計簿DataSet.Dispose()
                 Case Windows.Forms.DialogResult.No
-                    ' The DELETE commands below still run when closing is cancelled.
+                    ' Closing is cancelled, and the DELETE commands below do not run.
                     e.Cancel = True
+                    Exit Sub
             End Select
         End If
 

@@ -12,6 +12,7 @@ Public Class CloseTests
             program.Answer(DialogResult.No)
             program.Run(AddressOf form.Close)
             Assert.False(form.IsDisposed)
+            Assert.Equal(3, program.Query("SELECT 金額 FROM 支出データ").Count)
 
             program.Answer(DialogResult.Yes, DialogResult.No)
             form.BeginInvoke(New Action(AddressOf form.Close))

@@ -57,8 +57,10 @@ Public Class FixedCostAndDiaryTests
                             diary.DateTimePicker1.Value = day.AddDays(1)
                         End Sub)
             program.Type(diary.日記TextBox, "雨")
+            program.Execute("INSERT INTO 日記 (日記ID, 日記日付) VALUES (100, '2024/05/01(水)');")
             program.Run(AddressOf diary.Close)
             Assert.True(diary.Visible)
+            Assert.Equal(2, program.Query("SELECT 日記日付 FROM 日記").Count)
             Assert.Equal("未保存のデータがあります。保存せずに終了しますか?", program.Messages.Last())
 
             program.Answer(DialogResult.No)
@@ -75,6 +77,7 @@ Public Class FixedCostAndDiaryTests
                         End Sub)
             Assert.False(diary.Visible)
             Assert.Equal("保存しましました。", program.Messages.Last())
+            Assert.Empty(program.Query("SELECT 日記日付 FROM 日記 WHERE 日記 IS NULL"))
         End Using
     End Sub
 
