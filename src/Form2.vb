@@ -21,7 +21,11 @@ Public Class Form2
     Private Sub 固定費DataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles 固定費DataGridView.CellClick
 
         Dim 今月 As System.DateTime = System.DateTime.Now
-        Dim i As Integer
+        ' The clicked row; a header click gives -1 and adds nothing.
+        Dim i As Integer = e.RowIndex
+        If i < 0 Then
+            Exit Sub
+        End If
         ' Prefix for the payment day; for example, day 5 gives year/month/5 with no zero padding.
         Dim 月 As String = 今月.ToString("yyyy/MM/")
 
@@ -30,8 +34,9 @@ Public Class Form2
         Form1.支出データBindingSource.AddNew()
 
         '最後のクリックの場合行削除
-        If i = Form1.支出データDataGridView.RowCount - 1 Then
+        If i = 固定費DataGridView.RowCount - 1 Then
             Form1.支出データBindingSource.RemoveCurrent()
+            Exit Sub
         End If
         ' Source indexes follow the designer column order: 0 固定費, 1 仕訳, 2 金額, 3 支払方法, 4 支払日.
         Form1.支出データDataGridView.CurrentRow.Cells(1).Value = 月 & 固定費DataGridView.CurrentRow.Cells(4).Value

@@ -5,13 +5,17 @@ Public Class FixedCostAndDiaryTests
         Using program As New ProgramRunner()
             Dim month As String = Date.Today.ToString("yyyy/MM")
             program.Execute("INSERT INTO 仕訳 (仕訳) VALUES ('住居費');" &
-                            "INSERT INTO 固定費 (固定費, 金額, 仕訳, 支払日, 支払方法) VALUES ('家賃', 50000, '住居費', '25', '口座振替');" &
-                            "INSERT INTO 支出データ (支出日, 支出内容, 金額) VALUES ('" & month & "/01(月)', 'パン', 300), ('" & month & "/03(水)', '電気代', 5000);")
+                            "INSERT INTO 固定費 (固定費, 金額, 仕訳, 支払日, 支払方法) VALUES ('家賃', 50000, '住居費', '25', '口座振替'), ('電話', 3000, '通信費', '05', 'カード');")
             program.Start()
             Dim form = program.Form
             Dim fixedCosts = program.Open(Of Form2)(AddressOf form.Button22.PerformClick)
+            ' The blank last row adds nothing; the first fixed cost goes into an empty month, the next
+            ' one beside it.
+            program.CellEvent(fixedCosts.固定費DataGridView, "CellClick", 0, 2)
+            Assert.Equal(0, form.支出データBindingSource.Count)
+            program.CellEvent(fixedCosts.固定費DataGridView, "CellClick", 0, 1)
             program.CellEvent(fixedCosts.固定費DataGridView, "CellClick", 0, 0)
-            Assert.Equal({month & "/01(月) パン 300  ", month & "/03(水) 電気代 5000  ", month & "/25 家賃 50000 住居費 口座振替"},
+            Assert.Equal({month & "/25 家賃 50000 住居費 口座振替", month & "/05 電話 3000 通信費 カード"},
                          form.支出データBindingSource.Cast(Of DataRowView)().Select(Function(r) String.Join(" ", r("支出日"), r("支出内容"), r("金額"), r("仕訳"), r("支払方法"))))
             program.Run(AddressOf fixedCosts.Close)
         End Using
