@@ -222,8 +222,8 @@ Public Class Form3
                 Exit Do
             End If
 
-            Dim bango As String = CType(日記DataGridView.Rows(rnum).Cells(0).Value, String)
-            Dim nodename As String = CType(日記DataGridView.Rows(rnum).Cells(1).Value, String)
+            Dim bango As String = 日記DataGridView.Rows(rnum).Cells(0).Value.ToString()
+            Dim nodename As String = 日記DataGridView.Rows(rnum).Cells(1).Value.ToString()
 
             '行の縦位置
             Dim y As Integer = top + CCount * height

@@ -56,9 +56,9 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub DiaryMonthPrintsOnThePrinter()
+    Public Sub DiaryMonthWithAnEntryLeftBlankPrintsOnThePrinter()
         Using program As New ProgramRunner()
-            program.Execute("INSERT INTO 日記 (日記日付, 日記) VALUES ('2024/03/04(月)', '晴れ');")
+            program.Execute("INSERT INTO 日記 (日記日付, 日記) VALUES ('2024/03/04(月)', '晴れ'), ('2024/03/05(火)', NULL);")
             program.Start()
             Dim diary = program.Open(Of Form3)(AddressOf program.Form.Button40.PerformClick)
             Dim printed As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
@@ -71,7 +71,7 @@ Public Class PrintTests
                 waited += 200
             End While
             Assert.Equal(before + 1, Directory.GetFiles(printed).Length)
-            Assert.Equal(1, diary.日記BindingSource.Count)
+            Assert.Equal(2, diary.日記BindingSource.Count)
         End Using
     End Sub
 
