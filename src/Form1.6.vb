@@ -78,12 +78,10 @@ Partial Public Class Form1
         Next
         '支出
         For W = 0 To 仕訳DataGridView1.RowCount - 1
-            For k = 0 To 支出データDataGridView.RowCount - 1
-                ' Columns 1 to 13 of every category row are set to empty strings, so columns the
-                ' chosen branch does not fill show blank instead of totals from an earlier click.
-                For xa = 1 To 13
-                    仕訳DataGridView1.Rows(W).Cells(xa).Value = ""
-                Next
+            ' Columns 1 to 13 of every category row are set to empty strings, so columns the
+            ' chosen branch does not fill show blank instead of totals from an earlier click.
+            For xa = 1 To 13
+                仕訳DataGridView1.Rows(W).Cells(xa).Value = ""
             Next
         Next
 
@@ -2058,8 +2056,9 @@ Partial Public Class Form1
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
                 kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
-                fy = y - 10
-                支出データBindingSource.Filter = "支出日 <= '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                ' Every year up to y - 10: the dates before year y - 9.
+                fy = y - 9
+                支出データBindingSource.Filter = "支出日 < '" & fy & "' And 仕訳 Like '" & kanji & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
