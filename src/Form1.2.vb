@@ -271,7 +271,7 @@ Partial Public Class Form1
         ' position, so reordering the grid's columns changes which cell receives the date.
         youbi = DateTimePicker1.Value.Date
 
-        支出データDataGridView.CurrentRow.Cells(1).Value = DateTimePicker1.Value.Date & "(" & DateAndTime.WeekdayName(Weekday(youbi, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.System).Substring(0, 1) & ")"
+        支出データDataGridView.CurrentRow.Cells(1).Value = DateTimePicker1.Value.Date & "(" & DateAndTime.WeekdayName(Weekday(youbi, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
 
     End Sub
 
@@ -297,7 +297,7 @@ Partial Public Class Form1
 
         youbi = DateTimePicker1.Value.Date
 
-        支出データDataGridView.CurrentRow.Cells(1).Value = DateTimePicker1.Value.Date & "(" & DateAndTime.WeekdayName(Weekday(youbi, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.System).Substring(0, 1) & ")"
+        支出データDataGridView.CurrentRow.Cells(1).Value = DateTimePicker1.Value.Date & "(" & DateAndTime.WeekdayName(Weekday(youbi, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
         ' Mono's double-click leaves the cell's editor open with the old text, which ending the edit
         ' writes back.
         支出データDataGridView.RefreshEdit()

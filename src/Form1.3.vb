@@ -456,7 +456,7 @@ Partial Public Class Form1
 
         収入データDataGridView.CurrentRow.Cells(0).Value = _
             DateTimePicker1.Value.Date & _
-            "(" & WeekdayName(Weekday(dt, FirstDayOfWeek.Sunday)).Substring(0, 1) & ")"
+            "(" & WeekdayName(Weekday(dt, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
         ' Mono's double-click leaves the cell's editor open with the old text, which ending the edit
         ' writes back.
         収入データDataGridView.RefreshEdit()
@@ -475,7 +475,7 @@ Partial Public Class Form1
 
         収入データDataGridView.CurrentRow.Cells(0).Value = _
             DateTimePicker1.Value.Date & _
-            "(" & WeekdayName(Weekday(dt, FirstDayOfWeek.Sunday)).Substring(0, 1) & ")"
+            "(" & WeekdayName(Weekday(dt, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
 
     End Sub
 
