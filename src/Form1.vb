@@ -254,6 +254,7 @@ Partial Public Class Form1
         If dlg.ShowDialog() = DialogResult.OK Then
             document.Print()
         End If
+        dlg.Dispose()
     End Sub
 
     ' Every print starts from the first row and page 1.

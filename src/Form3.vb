@@ -157,6 +157,8 @@ Public Class Form3
             'OKボタンがクリックされた時だけ印刷する
             pd.Print()
         End If
+        dlg.Dispose()
+        pd.Dispose()
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, _
