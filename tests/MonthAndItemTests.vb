@@ -50,11 +50,14 @@ Public Class MonthAndItemTests
             program.Click(form.Button26)
             Assert.Equal({"電気代"}, form.支出BindingSource.Cast(Of DataRowView)().Select(Function(r) r("支出内容")))
 
-            ' A new expense with no 支出内容 matches every item; a month with no expense changes nothing.
-            program.Click(form.新規追加Button)
-            program.Click(form.Button26)
-            Assert.Equal(3, form.支出BindingSource.Count)
+            ' In a month with no expense neither the button nor an item's click changes anything; a
+            ' new expense with no 支出内容 matches every item.
             program.Click(If(Date.Today.Month = 1, form.Button2, form.Button1))
+            program.Click(form.Button26)
+            program.CellEvent(form.支出DataGridView, "CellClick", 1, 0)
+            Assert.Equal(1, form.支出BindingSource.Count)
+            program.Click(form.Button13)
+            program.Click(form.新規追加Button)
             program.Click(form.Button26)
             Assert.Equal(3, form.支出BindingSource.Count)
         End Using
