@@ -238,7 +238,7 @@ Partial Public Class Form1
                                  MessageBoxIcon.Question)
         ' RemoveCurrent only marks the row deleted in the DataSet, or drops it if it was never
         ' saved. The database keeps it until the table is saved.
-        If result = Windows.Forms.DialogResult.Yes Then
+        If result = Windows.Forms.DialogResult.Yes AndAlso 支出データBindingSource.Current IsNot Nothing Then
 
             '「はい」が選択された時の処理
             支出データBindingSource.RemoveCurrent()
@@ -283,7 +283,7 @@ Partial Public Class Form1
                                       MessageBoxButtons.YesNo,
                                          MessageBoxIcon.Question)
         ' The removal stays in memory until Button15 runs Update for 支出.
-        If result = Windows.Forms.DialogResult.Yes Then
+        If result = Windows.Forms.DialogResult.Yes AndAlso 支出BindingSource.Current IsNot Nothing Then
 
             '「はい」が選択された時の処理
             支出BindingSource.RemoveCurrent()
@@ -377,7 +377,7 @@ Partial Public Class Form1
                                       MessageBoxButtons.YesNo,
                                          MessageBoxIcon.Question)
         ' The removal stays in memory until Button20 runs Update for 仕訳.
-        If result = Windows.Forms.DialogResult.Yes Then
+        If result = Windows.Forms.DialogResult.Yes AndAlso 仕訳BindingSource.Current IsNot Nothing Then
 
             '「はい」が選択された時の処理
             仕訳BindingSource.RemoveCurrent()
@@ -410,7 +410,7 @@ Partial Public Class Form1
                                          MessageBoxButtons.YesNo,
                                          MessageBoxIcon.Question)
         ' The removal stays in memory until Button24 runs Update for 固定費.
-        If result = Windows.Forms.DialogResult.Yes Then
+        If result = Windows.Forms.DialogResult.Yes AndAlso 固定費BindingSource.Current IsNot Nothing Then
 
             '「はい」が選択された時の処理
             固定費BindingSource.RemoveCurrent()
@@ -487,7 +487,7 @@ Partial Public Class Form1
                                         MessageBoxIcon.Question)
         ' Only the in-memory row is removed; the database still holds it until the income table is
         ' saved.
-        If result = Windows.Forms.DialogResult.Yes Then
+        If result = Windows.Forms.DialogResult.Yes AndAlso 収入データBindingSource.Current IsNot Nothing Then
 
             '「はい」が選択された時の処理
             収入データBindingSource.RemoveCurrent()

@@ -85,7 +85,7 @@ Public Class Form3
             "削除確認", _
             MessageBoxButtons.YesNo, _
             MessageBoxIcon.Question)
-        If result = DialogResult.Yes Then
+        If result = DialogResult.Yes AndAlso Me.日記BindingSource.Current IsNot Nothing Then
             ' This only marks the row deleted in the DataSet; the database changes when 保存 calls
             ' Update.
             Me.日記BindingSource.RemoveCurrent()

@@ -71,4 +71,24 @@ Public Class MasterTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DeletingWithNothingListedDeletesNothing()
+        Using program As New ProgramRunner()
+            program.Start()
+            Dim form = program.Form
+            ' Button34 and Button35 show the 仕訳 and 固定費 masters before their delete buttons.
+            For Each button In {form.削除Button, form.Button28, form.Button14, form.Button34, form.Button19, form.Button35, form.Button23}
+                If button IsNot form.Button34 AndAlso button IsNot form.Button35 Then
+                    program.Answer(DialogResult.Yes)
+                End If
+                program.Click(button)
+            Next
+            Dim diary = program.Open(Of Form3)(AddressOf form.Button40.PerformClick)
+            program.Answer(DialogResult.Yes)
+            program.Run(AddressOf diary.削除Button.PerformClick)
+            Assert.Equal(Enumerable.Repeat("選択したデータを削除しますか?", 6), program.Messages.Skip(2))
+            program.Run(AddressOf diary.Close)
+        End Using
+    End Sub
+
 End Class
