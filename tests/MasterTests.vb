@@ -76,13 +76,17 @@ Public Class MasterTests
         Using program As New ProgramRunner()
             program.Start()
             Dim form = program.Form
-            ' Button34 and Button35 show the 仕訳 and 固定費 masters before their delete buttons.
-            For Each button In {form.削除Button, form.Button28, form.Button14, form.Button34, form.Button19, form.Button35, form.Button23}
-                If button IsNot form.Button34 AndAlso button IsNot form.Button35 Then
-                    program.Answer(DialogResult.Yes)
-                End If
-                program.Click(button)
-            Next
+            Dim delete = Sub(button As Button)
+                             program.Answer(DialogResult.Yes)
+                             program.Click(button)
+                         End Sub
+            delete(form.削除Button)
+            delete(form.Button28)
+            delete(form.Button14)
+            program.Click(form.Button34)
+            delete(form.Button19)
+            program.Click(form.Button35)
+            delete(form.Button23)
             Dim diary = program.Open(Of Form3)(AddressOf form.Button40.PerformClick)
             program.Answer(DialogResult.Yes)
             program.Run(AddressOf diary.削除Button.PerformClick)
