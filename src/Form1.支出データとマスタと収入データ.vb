@@ -343,7 +343,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         '押されたキーが「Enter」かどうか調べる
-        If e.KeyChar = CChar(ChrW(13)) Then
+        If e.KeyChar = ControlChars.Cr Then
             'イベントをキャンセルする
             e.Handled = True
 
@@ -353,7 +353,7 @@ Partial Public Class Form1
 
     Private Sub TextBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         '押されたキーが「Enter」かどうか調べる
-        If e.KeyChar = CChar(ChrW(13)) Then
+        If e.KeyChar = ControlChars.Cr Then
             'イベントをキャンセルする
             e.Handled = True
 
@@ -433,7 +433,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TextBox3_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
         'Enter keyが、押されたかどうか調べる
-        If e.KeyChar = CChar(ChrW(13)) Then
+        If e.KeyChar = ControlChars.Cr Then
             'イベントをキャンセルする
             e.Handled = True
 

@@ -230,14 +230,14 @@ Partial Public Class Form1
     ''' search can be made from the keyboard alone.
     ''' </summary>
     Private Sub 支出内容TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 支出内容TextBox.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True                '「Enterキー押された」を無効にする
             仕訳TextBox.Focus()                '次の入力欄にフォーカス移動
         End If
     End Sub
 
     Private Sub 仕訳TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 仕訳TextBox.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True                '「Enterキー押された」を無効にする
             検索Button.Focus()                '次の入力欄にフォーカス移動
         End If
