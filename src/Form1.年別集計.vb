@@ -43,12 +43,9 @@ Partial Public Class Form1
         TextBox54.Visible = True
         TextBox55.Visible = True
 
-        '日付変数
-        Dim nowdate As DateTime = DateTime.Now
-
         ' fy is a String, so y minus an offset becomes its decimal digits when assigned and can be
         ' spliced straight into the filter text.
-        Dim fy, kanji, zdate, zdate2 As String
+        Dim fy, siwake As String
         ' Cell values are added late-bound into these Integers. A fractional amount is rounded to
         ' the nearest integer with halves going to the even one, and a running total above
         ' 2,147,483,647 throws OverflowException.
@@ -62,15 +59,12 @@ Partial Public Class Form1
         Dim strCount As Integer
 
         '現在の日付
-        Dim nowdate2 As DateTime = Date.Now
         ' Every column year below is an offset from this calendar year, so the layout moves on by
         ' one column on the first click after a new year begins.
-        Dim y As Integer = nowdate2.Year()
+        Dim y As Integer = Date.Now.Year
 
 
         'データグリッド初期化処理
-        zdate = nowdate.ToString("yyyy/")
-        zdate2 = nowdate.ToString("yyyy年")
 
         '収入
         For xjj = 1 To 13
@@ -170,10 +164,10 @@ Partial Public Class Form1
                 ' unchanged, so a name containing an apostrophe ends the literal early and setting
                 ' the filter throws. Like with a trailing % also takes categories whose names
                 ' merely start with this one.
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Year y - 1, written to column 1 of this row.
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 ' Reset for each row, so each cell holds only its own category and year.
                 syouhi = 0
                 ' Cell 3 of every expense row left by the filter is the amount added up.
@@ -185,11 +179,11 @@ Partial Public Class Form1
             ' Second pass over the same categories, this time for the current year, filling column
             ' 2.
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' The filter is rebuilt for every row and every year, so each cell costs one
                 ' refiltering of the expense table.
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -200,11 +194,11 @@ Partial Public Class Form1
             ' makes the index negative, and Rows throws.
             strCount = 仕訳DataGridView1.RowCount - 2
             ' Category name of the total row, used to filter exactly like the category rows.
-            kanji = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
+            siwake = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
             ' Column 1 of this row is computed once more for y - 1 just before the total is taken,
             ' so the sum reads the value this pass wrote.
             fy = y - 1
-            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
             ' Starts from zero, so the column 1 value is not added onto the sum left by the
             ' previous pass.
             syouhi = 0
@@ -278,10 +272,10 @@ Partial Public Class Form1
             For i = 0 To 仕訳DataGridView1.RowCount - 1
                 ' Expense passes follow the same oldest-first order, each pass filling one column
                 ' for every category row.
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' y - 2 fills column 1.
                 fy = y - 2
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -290,9 +284,9 @@ Partial Public Class Form1
             Next
             ' y - 1 fills column 2.
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -301,9 +295,9 @@ Partial Public Class Form1
             Next
             ' Current year fills column 3, the highlighted column.
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -313,10 +307,10 @@ Partial Public Class Form1
             ' The total row becomes the sum of columns 1, 2 and 3. Only columns this branch filled
             ' are added; columns 4 to 12 still hold the empty strings from the reset.
             strCount = 仕訳DataGridView1.RowCount - 2
-            kanji = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
+            siwake = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
             ' y - 2 again, refreshing column 1 of the total row before the sum.
             fy = y - 2
-            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
             syouhi = 0
             For W = 0 To 支出データDataGridView.RowCount - 1
                 syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -399,10 +393,10 @@ Partial Public Class Form1
 
             '支出データ
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Expense for y - 3 fills column 1.
                 fy = y - 3
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -411,10 +405,10 @@ Partial Public Class Form1
             Next
 
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' y - 2 fills column 2.
                 fy = y - 2
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -423,10 +417,10 @@ Partial Public Class Form1
             Next
 
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' y - 1 fills column 3.
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -434,10 +428,10 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(3).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Current year fills column 4.
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -447,10 +441,10 @@ Partial Public Class Form1
             ' The total row sums columns 1 to 4. Columns 5 to 12 are left out because they still
             ' hold empty strings.
             strCount = 仕訳DataGridView1.RowCount - 2
-            kanji = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
+            siwake = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
             ' y - 3 refreshes column 1 of the total row.
             fy = y - 3
-            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
             syouhi = 0
             For W = 0 To 支出データDataGridView.RowCount - 1
                 syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -548,10 +542,10 @@ Partial Public Class Form1
 
             '支出データ
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Expense for y - 4 fills column 1.
                 fy = y - 4
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -559,9 +553,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(1).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 3
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -569,9 +563,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(2).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 2
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -579,9 +573,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(3).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -589,10 +583,10 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(4).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Current year fills column 5, the highlighted column.
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -601,10 +595,10 @@ Partial Public Class Form1
             Next
             ' The total row sums columns 1 to 5.
             strCount = 仕訳DataGridView1.RowCount - 2
-            kanji = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
+            siwake = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
             ' y - 4 refreshes column 1 of the total row before the sum.
             fy = y - 4
-            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
             syouhi = 0
             For W = 0 To 支出データDataGridView.RowCount - 1
                 syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -717,10 +711,10 @@ Partial Public Class Form1
 
             '支出データ
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Expense for y - 5 fills column 1.
                 fy = y - 5
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -728,9 +722,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(1).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 4
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -738,9 +732,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(2).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 3
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -748,9 +742,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(3).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 2
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -758,9 +752,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(4).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -768,10 +762,10 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(5).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Current year fills column 6.
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -780,10 +774,10 @@ Partial Public Class Form1
             Next
             ' The total row sums columns 1 to 6.
             strCount = 仕訳DataGridView1.RowCount - 2
-            kanji = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
+            siwake = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
             ' y - 5 refreshes column 1 of the total row.
             fy = y - 5
-            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
             syouhi = 0
             For W = 0 To 支出データDataGridView.RowCount - 1
                 syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -910,10 +904,10 @@ Partial Public Class Form1
             収入データDataGridView1.Rows(0).Cells(7).Value = syouhi7
             '支出データ
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Expense for y - 6 fills column 1.
                 fy = y - 6
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -922,9 +916,9 @@ Partial Public Class Form1
             Next
 
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 5
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -932,9 +926,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(2).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 4
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -942,9 +936,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(3).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 3
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -952,9 +946,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(4).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 2
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -962,9 +956,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(5).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -972,10 +966,10 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(6).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Current year fills column 7.
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -984,10 +978,10 @@ Partial Public Class Form1
             Next
             ' The total row sums columns 1 to 7.
             strCount = 仕訳DataGridView1.RowCount - 2
-            kanji = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
+            siwake = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
             ' y - 6 refreshes column 1 of the total row.
             fy = y - 6
-            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
             syouhi = 0
             For W = 0 To 支出データDataGridView.RowCount - 1
                 syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1129,10 +1123,10 @@ Partial Public Class Form1
             収入データDataGridView1.Rows(0).Cells(8).Value = syouhi8
             '支出データ
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Expense for y - 7 fills column 1.
                 fy = y - 7
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1141,9 +1135,9 @@ Partial Public Class Form1
             Next
 
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 6
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1151,9 +1145,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(2).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 5
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1161,9 +1155,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(3).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 4
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1171,9 +1165,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(4).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 3
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1181,9 +1175,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(5).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 2
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1191,9 +1185,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(6).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1201,10 +1195,10 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(7).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Current year fills column 8.
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1213,10 +1207,10 @@ Partial Public Class Form1
             Next
             ' The total row sums columns 1 to 8.
             strCount = 仕訳DataGridView1.RowCount - 2
-            kanji = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
+            siwake = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
             ' y - 7 refreshes column 1 of the total row.
             fy = y - 7
-            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
             syouhi = 0
             For W = 0 To 支出データDataGridView.RowCount - 1
                 syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1374,10 +1368,10 @@ Partial Public Class Form1
             収入データDataGridView1.Rows(0).Cells(9).Value = syouhi9
             '支出データ
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Expense for y - 8 fills column 1.
                 fy = y - 8
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1386,9 +1380,9 @@ Partial Public Class Form1
             Next
 
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 7
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1396,9 +1390,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(2).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 6
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1406,9 +1400,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(3).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 5
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1416,9 +1410,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(4).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 4
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1426,9 +1420,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(5).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 3
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1436,9 +1430,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(6).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 2
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1446,9 +1440,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(7).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1456,10 +1450,10 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(8).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Current year fills column 9.
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1468,10 +1462,10 @@ Partial Public Class Form1
             Next
             ' The total row sums columns 1 to 9.
             strCount = 仕訳DataGridView1.RowCount - 2
-            kanji = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
+            siwake = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
             ' y - 8 refreshes column 1 of the total row.
             fy = y - 8
-            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
             syouhi = 0
             For W = 0 To 支出データDataGridView.RowCount - 1
                 syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1644,10 +1638,10 @@ Partial Public Class Form1
             収入データDataGridView1.Rows(0).Cells(10).Value = syouhi10
             '支出データ
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Expense for y - 9 fills column 1.
                 fy = y - 9
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1655,9 +1649,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(1).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 8
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1665,9 +1659,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(2).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 7
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1675,9 +1669,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(3).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 6
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1685,9 +1679,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(4).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 5
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1695,9 +1689,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(5).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 4
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1705,9 +1699,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(6).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 3
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1715,9 +1709,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(7).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 2
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1725,9 +1719,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(8).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1735,10 +1729,10 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(9).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Current year fills column 10.
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1747,10 +1741,10 @@ Partial Public Class Form1
             Next
             ' The total row sums columns 1 to 10.
             strCount = 仕訳DataGridView1.RowCount - 2
-            kanji = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
+            siwake = 仕訳DataGridView1.Rows(strCount).Cells(0).Value
             ' y - 9 refreshes column 1 of the total row.
             fy = y - 9
-            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+            支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
             syouhi = 0
             For W = 0 To 支出データDataGridView.RowCount - 1
                 syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1943,10 +1937,10 @@ Partial Public Class Form1
                 ' With R category rows, this branch sets the expense filter 11 × R times here,
                 ' plus R more times in the pass after the current year. With 20 rows that is 240
                 ' refilterings of the whole 支出データ table.
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Expense for y - 10 fills column 1.
                 fy = y - 10
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1954,9 +1948,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(1).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 9
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1964,9 +1958,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(2).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 8
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1974,9 +1968,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(3).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 7
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1984,9 +1978,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(4).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 6
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -1994,9 +1988,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(5).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 5
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -2004,9 +1998,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(6).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 4
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -2014,9 +2008,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(7).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 3
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -2024,9 +2018,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(8).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 2
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -2034,9 +2028,9 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(9).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 fy = y - 1
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -2044,10 +2038,10 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(10).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Current year fills column 11, the highlighted column.
                 fy = y
-                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 Like '" & fy & "%' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
@@ -2055,10 +2049,10 @@ Partial Public Class Form1
                 仕訳DataGridView1.Rows(i).Cells(11).Value = syouhi
             Next
             For i = 0 To 仕訳DataGridView1.RowCount - 1
-                kanji = 仕訳DataGridView1.Rows(i).Cells(0).Value
+                siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
                 ' Every year up to y - 10: the dates before year y - 9.
                 fy = y - 9
-                支出データBindingSource.Filter = "支出日 < '" & fy & "' And 仕訳 Like '" & kanji & "%'"
+                支出データBindingSource.Filter = "支出日 < '" & fy & "' And 仕訳 Like '" & siwake & "%'"
                 syouhi = 0
                 For W = 0 To 支出データDataGridView.RowCount - 1
                     syouhi = syouhi + 支出データDataGridView.Rows(W).Cells(3).Value
