@@ -13,20 +13,18 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PrintDocument4_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument4.PrintPage
         ' The font sizes are in points, made into the millimetre units that the page is drawn in.
-        Dim iro As Font = 印刷Font(12) 'フォント
+        Dim Font12 As Font = 印刷Font(12) 'フォント
 
-        Dim tekiyou As Font = 印刷Font(10) 'フォント
-        Dim mekk As Font = 印刷Font(8) 'フォント
-        Dim gothic As Brush = Brushes.Black
-        Dim pdform As Graphics = e.Graphics
+        Dim Font10 As Font = 印刷Font(10) 'フォント
+        Dim Font8 As Font = 印刷Font(8) 'フォント
+        Dim myGraph As Graphics = e.Graphics
         'ペンを作成する 
         Dim SPen As New Pen(Color.Black, 0.3)  '線の太さ
-        Dim GPen As New Pen(Color.Black, 0.1)  '線の太さ
 
         ' From here on every x/y coordinate and the pen widths are in millimetres. This includes
         ' the 0.3 width of SPen, even though the pen was created before this line, because pen
         ' width is applied in world units when the line is drawn.
-        ミリ単位にする(pdform)
+        ミリ単位にする(myGraph)
         ' Slot 0 holds the label heading, slots 1 to 10 the year headings, and slots 14 and 15 the
         ' section label and title. Slots 11 to 13 and 16 to 20 are never written, so they stay
         ' Nothing.
@@ -51,13 +49,13 @@ Partial Public Class Form1
 
         ' The section label sits at y=75, below the income row and above the first journal row at
         ' y=85.
-        pdform.DrawString(head(14), mekk, gothic, 30, 75)
-        pdform.DrawString(head(15), iro, gothic, 120, 35)
+        myGraph.DrawString(head(14), Font8, Brushes.Black, 30, 75)
+        myGraph.DrawString(head(15), Font12, Brushes.Black, 120, 35)
         ' These two rules frame the income row: the headings sit at y=50 just above the 55 mm
         ' rule, and the income amounts sit at y=60 between the rules. Both rules run to x=198,
         ' which is past the rightmost amount column (right edge 179).
-        pdform.DrawLine(SPen, 30, 55, 198, 55)
-        pdform.DrawLine(SPen, 30, 70, 198, 70)
+        myGraph.DrawLine(SPen, 30, 55, 198, 55)
+        myGraph.DrawLine(SPen, 30, 70, 198, 70)
 
         ' The branch is picked from the year elapsed between the start year and the current year,
         ' by the computer clock. Elapsed 0 prints 2 amount columns, and each further year adds
@@ -72,9 +70,9 @@ Partial Public Class Form1
             ' Each year heading starts about 8 mm left of the right edge of its amount column (54
             ' for 62, 67 for 75). This keeps a four-digit year over the end of the figures below
             ' it.
-            pdform.DrawString(head(0), tekiyou, gothic, 30, 50)
-            pdform.DrawString(head(1), tekiyou, gothic, 54, 50)
-            pdform.DrawString(head(2), tekiyou, gothic, 67, 50)
+            myGraph.DrawString(head(0), Font10, Brushes.Black, 30, 50)
+            myGraph.DrawString(head(1), Font10, Brushes.Black, 54, 50)
+            myGraph.DrawString(head(2), Font10, Brushes.Black, 67, 50)
 
             Dim tekiyou1 As String
 
@@ -108,9 +106,9 @@ Partial Public Class Form1
             ' 13 mm to the right.
             hidari12 = 75 - Len(koumoku22) - Len(Replace(hidari1, ",", "")) * 0.425
 
-            pdform.DrawString(tekiyou1, mekk, gothic, 30, 60)
-            pdform.DrawString(koumoku1, mekk, gothic, hidari10, 60)
-            pdform.DrawString(koumoku22, mekk, gothic, hidari12, 60)
+            myGraph.DrawString(tekiyou1, Font8, Brushes.Black, 30, 60)
+            myGraph.DrawString(koumoku1, Font8, Brushes.Black, hidari10, 60)
+            myGraph.DrawString(koumoku22, Font8, Brushes.Black, hidari12, 60)
 
             ' The first journal row is printed at y=85 mm, below the section label at 75.
             Dim sutto0 As Integer = 85 '仕訳配列の開始位置
@@ -165,9 +163,9 @@ Partial Public Class Form1
                 ' Every cell of a row shares one y, 85 + GyoCount * pitch. GyoCount restarts at 0
                 ' on each page while rnum does not, so the first row of every page prints at 85
                 ' mm.
-                pdform.DrawString(tekiyou2, mekk, gothic, 30, sutto0 + GyoCount * current)
-                pdform.DrawString(koumoku2, mekk, gothic, hidari, sutto0 + GyoCount * current)
-                pdform.DrawString(koumoku23, mekk, gothic, hidari2, sutto0 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto0 + GyoCount * current)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari, sutto0 + GyoCount * current)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari2, sutto0 + GyoCount * current)
 
                 ' rnum must advance inside the loop. It is the only thing that moves the next page
                 ' on, and the loop stops only when it reaches RowCount exactly.
@@ -186,10 +184,10 @@ Partial Public Class Form1
 
             ' Elapsed 1: three year columns (start-1, start, start+1), with amount right edges at
             ' 62, 75 and 88. Both grids need cells 0 to 3.
-            pdform.DrawString(head(0), tekiyou, gothic, 30, 50)
-            pdform.DrawString(head(1), tekiyou, gothic, 54, 50)
-            pdform.DrawString(head(2), tekiyou, gothic, 67, 50)
-            pdform.DrawString(head(3), tekiyou, gothic, 80, 50)
+            myGraph.DrawString(head(0), Font10, Brushes.Black, 30, 50)
+            myGraph.DrawString(head(1), Font10, Brushes.Black, 54, 50)
+            myGraph.DrawString(head(2), Font10, Brushes.Black, 67, 50)
+            myGraph.DrawString(head(3), Font10, Brushes.Black, 80, 50)
             Dim tekiyou1 As String
             Dim hidari As Integer
             Dim naka As Integer
@@ -218,10 +216,10 @@ Partial Public Class Form1
             ' 75 columns.
             hidari6 = 88 - Len(koumoku3) - Len(Replace(migi, ",", "")) * 0.425
 
-            pdform.DrawString(tekiyou1, mekk, gothic, 30, 60)
-            pdform.DrawString(koumoku1, mekk, gothic, hidari4, 60)
-            pdform.DrawString(koumoku22, mekk, gothic, hidari5, 60)
-            pdform.DrawString(koumoku3, mekk, gothic, hidari6, 60)
+            myGraph.DrawString(tekiyou1, Font8, Brushes.Black, 30, 60)
+            myGraph.DrawString(koumoku1, Font8, Brushes.Black, hidari4, 60)
+            myGraph.DrawString(koumoku22, Font8, Brushes.Black, hidari5, 60)
+            myGraph.DrawString(koumoku3, Font8, Brushes.Black, hidari6, 60)
 
 
 
@@ -267,10 +265,10 @@ Partial Public Class Form1
                 ' 81.3 mm.
                 hidari9 = 88 - Len(koumoku234) - Len(Replace(koumoku234, ",", "")) * 0.425
 
-                pdform.DrawString(tekiyou2, mekk, gothic, 30, sutto1 + GyoCount * current)
-                pdform.DrawString(koumoku2, mekk, gothic, hidari7, sutto1 + GyoCount * current)
-                pdform.DrawString(koumoku23, mekk, gothic, hidari8, sutto1 + GyoCount * current)
-                pdform.DrawString(koumoku234, mekk, gothic, hidari9, sutto1 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto1 + GyoCount * current)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari7, sutto1 + GyoCount * current)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari8, sutto1 + GyoCount * current)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari9, sutto1 + GyoCount * current)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -283,11 +281,11 @@ Partial Public Class Form1
 
             ' Elapsed 2: four year columns, with right edges at 62, 75, 88 and 101. Both grids
             ' need cells 0 to 4.
-            pdform.DrawString(head(0), tekiyou, gothic, 30, 50)
-            pdform.DrawString(head(1), tekiyou, gothic, 54, 50)
-            pdform.DrawString(head(2), tekiyou, gothic, 67, 50)
-            pdform.DrawString(head(3), tekiyou, gothic, 80, 50)
-            pdform.DrawString(head(4), tekiyou, gothic, 93, 50)
+            myGraph.DrawString(head(0), Font10, Brushes.Black, 30, 50)
+            myGraph.DrawString(head(1), Font10, Brushes.Black, 54, 50)
+            myGraph.DrawString(head(2), Font10, Brushes.Black, 67, 50)
+            myGraph.DrawString(head(3), Font10, Brushes.Black, 80, 50)
+            myGraph.DrawString(head(4), Font10, Brushes.Black, 93, 50)
             Dim tekiyou1 As String
             Dim hidari As Integer
             Dim naka As Integer
@@ -316,11 +314,11 @@ Partial Public Class Form1
             koumoku34 = migi1.ToString("#,##0")
             ' The fourth income amount is right-aligned against 101 mm.
             hidari11 = 101 - Len(koumoku34) - Len(Replace(migi1, ",", "")) * 0.425
-            pdform.DrawString(tekiyou1, mekk, gothic, 30, 60)
-            pdform.DrawString(koumoku1, mekk, gothic, hidari4, 60)
-            pdform.DrawString(koumoku22, mekk, gothic, hidari5, 60)
-            pdform.DrawString(koumoku3, mekk, gothic, hidari6, 60)
-            pdform.DrawString(koumoku34, mekk, gothic, hidari11, 60)
+            myGraph.DrawString(tekiyou1, Font8, Brushes.Black, 30, 60)
+            myGraph.DrawString(koumoku1, Font8, Brushes.Black, hidari4, 60)
+            myGraph.DrawString(koumoku22, Font8, Brushes.Black, hidari5, 60)
+            myGraph.DrawString(koumoku3, Font8, Brushes.Black, hidari6, 60)
+            myGraph.DrawString(koumoku34, Font8, Brushes.Black, hidari11, 60)
 
 
             Dim sutto2 As Integer = 85 '仕訳配列の開始位置
@@ -372,11 +370,11 @@ Partial Public Class Form1
                 hidari16 = 101 - Len(koumoku2345) - Len(Replace(koumoku2345, ",", "")) * 0.425
 
 
-                pdform.DrawString(tekiyou2, mekk, gothic, 30, sutto2 + GyoCount * current)
-                pdform.DrawString(koumoku2, mekk, gothic, hidari13, sutto2 + GyoCount * current)
-                pdform.DrawString(koumoku23, mekk, gothic, hidari14, sutto2 + GyoCount * current)
-                pdform.DrawString(koumoku234, mekk, gothic, hidari15, sutto2 + GyoCount * current)
-                pdform.DrawString(koumoku2345, mekk, gothic, hidari16, sutto2 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto2 + GyoCount * current)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari13, sutto2 + GyoCount * current)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari14, sutto2 + GyoCount * current)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari15, sutto2 + GyoCount * current)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari16, sutto2 + GyoCount * current)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -389,12 +387,12 @@ Partial Public Class Form1
 
             ' Elapsed 3: five year columns, with right edges up to 114. The head(5) heading starts
             ' at 105, about 9 mm left of its edge. Both grids need cells 0 to 5.
-            pdform.DrawString(head(0), tekiyou, gothic, 30, 50)
-            pdform.DrawString(head(1), tekiyou, gothic, 54, 50)
-            pdform.DrawString(head(2), tekiyou, gothic, 67, 50)
-            pdform.DrawString(head(3), tekiyou, gothic, 80, 50)
-            pdform.DrawString(head(4), tekiyou, gothic, 93, 50)
-            pdform.DrawString(head(5), tekiyou, gothic, 105, 50)
+            myGraph.DrawString(head(0), Font10, Brushes.Black, 30, 50)
+            myGraph.DrawString(head(1), Font10, Brushes.Black, 54, 50)
+            myGraph.DrawString(head(2), Font10, Brushes.Black, 67, 50)
+            myGraph.DrawString(head(3), Font10, Brushes.Black, 80, 50)
+            myGraph.DrawString(head(4), Font10, Brushes.Black, 93, 50)
+            myGraph.DrawString(head(5), Font10, Brushes.Black, 105, 50)
 
             Dim tekiyou1 As String
             Dim hidari As Integer
@@ -431,12 +429,12 @@ Partial Public Class Form1
             koumoku345 = migi2.ToString("#,##0")
             ' The fifth income amount is right-aligned against 114 mm.
             hidari12 = 114 - Len(koumoku345) - Len(Replace(migi2, ",", "")) * 0.425
-            pdform.DrawString(tekiyou1, mekk, gothic, 30, 60)
-            pdform.DrawString(koumoku1, mekk, gothic, hidari4, 60)
-            pdform.DrawString(koumoku22, mekk, gothic, hidari5, 60)
-            pdform.DrawString(koumoku3, mekk, gothic, hidari6, 60)
-            pdform.DrawString(koumoku34, mekk, gothic, hidari11, 60)
-            pdform.DrawString(koumoku345, mekk, gothic, hidari12, 60)
+            myGraph.DrawString(tekiyou1, Font8, Brushes.Black, 30, 60)
+            myGraph.DrawString(koumoku1, Font8, Brushes.Black, hidari4, 60)
+            myGraph.DrawString(koumoku22, Font8, Brushes.Black, hidari5, 60)
+            myGraph.DrawString(koumoku3, Font8, Brushes.Black, hidari6, 60)
+            myGraph.DrawString(koumoku34, Font8, Brushes.Black, hidari11, 60)
+            myGraph.DrawString(koumoku345, Font8, Brushes.Black, hidari12, 60)
 
             Dim sutto3 As Integer = 85 '仕訳配列の開始位置
             Dim current As Integer = 印刷行間() '行間の設定
@@ -490,12 +488,12 @@ Partial Public Class Form1
                 ' The fifth journal amount is aligned against 114 mm.
                 hidari17 = 114 - Len(koumoku23456) - Len(Replace(koumoku23456, ",", "")) * 0.425
 
-                pdform.DrawString(tekiyou2, mekk, gothic, 30, sutto3 + GyoCount * current)
-                pdform.DrawString(koumoku2, mekk, gothic, hidari7, sutto3 + GyoCount * current)
-                pdform.DrawString(koumoku23, mekk, gothic, hidari8, sutto3 + GyoCount * current)
-                pdform.DrawString(koumoku234, mekk, gothic, hidari9, sutto3 + GyoCount * current)
-                pdform.DrawString(koumoku2345, mekk, gothic, hidari10, sutto3 + GyoCount * current)
-                pdform.DrawString(koumoku23456, mekk, gothic, hidari17, sutto3 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto3 + GyoCount * current)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari7, sutto3 + GyoCount * current)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari8, sutto3 + GyoCount * current)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari9, sutto3 + GyoCount * current)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari10, sutto3 + GyoCount * current)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari17, sutto3 + GyoCount * current)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -508,13 +506,13 @@ Partial Public Class Form1
 
             ' Elapsed 4: six year columns, with right edges up to 127. Both grids need cells 0 to
             ' 6.
-            pdform.DrawString(head(0), tekiyou, gothic, 30, 50)
-            pdform.DrawString(head(1), tekiyou, gothic, 54, 50)
-            pdform.DrawString(head(2), tekiyou, gothic, 67, 50)
-            pdform.DrawString(head(3), tekiyou, gothic, 80, 50)
-            pdform.DrawString(head(4), tekiyou, gothic, 93, 50)
-            pdform.DrawString(head(5), tekiyou, gothic, 105, 50)
-            pdform.DrawString(head(6), tekiyou, gothic, 118, 50)
+            myGraph.DrawString(head(0), Font10, Brushes.Black, 30, 50)
+            myGraph.DrawString(head(1), Font10, Brushes.Black, 54, 50)
+            myGraph.DrawString(head(2), Font10, Brushes.Black, 67, 50)
+            myGraph.DrawString(head(3), Font10, Brushes.Black, 80, 50)
+            myGraph.DrawString(head(4), Font10, Brushes.Black, 93, 50)
+            myGraph.DrawString(head(5), Font10, Brushes.Black, 105, 50)
+            myGraph.DrawString(head(6), Font10, Brushes.Black, 118, 50)
 
             Dim tekiyou1 As String
             Dim hidari As Integer
@@ -555,13 +553,13 @@ Partial Public Class Form1
             koumoku3456 = migi3.ToString("#,##0")
             ' The sixth income amount is right-aligned against 127 mm.
             hidari13 = 127 - Len(koumoku3456) - Len(Replace(migi3, ",", "")) * 0.425
-            pdform.DrawString(tekiyou1, mekk, gothic, 30, 60)
-            pdform.DrawString(koumoku1, mekk, gothic, hidari4, 60)
-            pdform.DrawString(koumoku22, mekk, gothic, hidari5, 60)
-            pdform.DrawString(koumoku3, mekk, gothic, hidari6, 60)
-            pdform.DrawString(koumoku34, mekk, gothic, hidari11, 60)
-            pdform.DrawString(koumoku345, mekk, gothic, hidari12, 60)
-            pdform.DrawString(koumoku3456, mekk, gothic, hidari13, 60)
+            myGraph.DrawString(tekiyou1, Font8, Brushes.Black, 30, 60)
+            myGraph.DrawString(koumoku1, Font8, Brushes.Black, hidari4, 60)
+            myGraph.DrawString(koumoku22, Font8, Brushes.Black, hidari5, 60)
+            myGraph.DrawString(koumoku3, Font8, Brushes.Black, hidari6, 60)
+            myGraph.DrawString(koumoku34, Font8, Brushes.Black, hidari11, 60)
+            myGraph.DrawString(koumoku345, Font8, Brushes.Black, hidari12, 60)
+            myGraph.DrawString(koumoku3456, Font8, Brushes.Black, hidari13, 60)
 
 
             Dim sutto4 As Integer = 85 '仕訳配列の開始位置
@@ -624,13 +622,13 @@ Partial Public Class Form1
                 ' The sixth journal amount is aligned against 127 mm.
                 hidari15 = 127 - Len(koumoku234567) - Len(Replace(koumoku234567, ",", "")) * 0.425
 
-                pdform.DrawString(tekiyou2, mekk, gothic, 30, sutto4 + GyoCount * current)
-                pdform.DrawString(koumoku2, mekk, gothic, hidari7, sutto4 + GyoCount * current)
-                pdform.DrawString(koumoku23, mekk, gothic, hidari8, sutto4 + GyoCount * current)
-                pdform.DrawString(koumoku234, mekk, gothic, hidari9, sutto4 + GyoCount * current)
-                pdform.DrawString(koumoku2345, mekk, gothic, hidari10, sutto4 + GyoCount * current)
-                pdform.DrawString(koumoku23456, mekk, gothic, hidari14, sutto4 + GyoCount * current)
-                pdform.DrawString(koumoku234567, mekk, gothic, hidari15, sutto4 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto4 + GyoCount * current)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari7, sutto4 + GyoCount * current)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari8, sutto4 + GyoCount * current)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari9, sutto4 + GyoCount * current)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari10, sutto4 + GyoCount * current)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari14, sutto4 + GyoCount * current)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari15, sutto4 + GyoCount * current)
 
 
                 rnum = rnum + 1  'カウント
@@ -645,14 +643,14 @@ Partial Public Class Form1
 
             ' Elapsed 5: seven year columns, with right edges up to 140. Both grids need cells 0
             ' to 7.
-            pdform.DrawString(head(0), tekiyou, gothic, 30, 50)
-            pdform.DrawString(head(1), tekiyou, gothic, 54, 50)
-            pdform.DrawString(head(2), tekiyou, gothic, 67, 50)
-            pdform.DrawString(head(3), tekiyou, gothic, 80, 50)
-            pdform.DrawString(head(4), tekiyou, gothic, 93, 50)
-            pdform.DrawString(head(5), tekiyou, gothic, 105, 50)
-            pdform.DrawString(head(6), tekiyou, gothic, 118, 50)
-            pdform.DrawString(head(7), tekiyou, gothic, 131, 50)
+            myGraph.DrawString(head(0), Font10, Brushes.Black, 30, 50)
+            myGraph.DrawString(head(1), Font10, Brushes.Black, 54, 50)
+            myGraph.DrawString(head(2), Font10, Brushes.Black, 67, 50)
+            myGraph.DrawString(head(3), Font10, Brushes.Black, 80, 50)
+            myGraph.DrawString(head(4), Font10, Brushes.Black, 93, 50)
+            myGraph.DrawString(head(5), Font10, Brushes.Black, 105, 50)
+            myGraph.DrawString(head(6), Font10, Brushes.Black, 118, 50)
+            myGraph.DrawString(head(7), Font10, Brushes.Black, 131, 50)
             Dim tekiyou1 As String
             Dim hidari As Integer
             Dim naka As Integer
@@ -698,14 +696,14 @@ Partial Public Class Form1
             koumoku34567 = migi4.ToString("#,##0")
             ' The seventh income amount is right-aligned against 140 mm.
             hidari18 = 140 - Len(koumoku34567) - Len(Replace(migi4, ",", "")) * 0.425
-            pdform.DrawString(tekiyou1, mekk, gothic, 30, 60)
-            pdform.DrawString(koumoku1, mekk, gothic, hidari4, 60)
-            pdform.DrawString(koumoku22, mekk, gothic, hidari5, 60)
-            pdform.DrawString(koumoku3, mekk, gothic, hidari6, 60)
-            pdform.DrawString(koumoku34, mekk, gothic, hidari11, 60)
-            pdform.DrawString(koumoku345, mekk, gothic, hidari12, 60)
-            pdform.DrawString(koumoku3456, mekk, gothic, hidari13, 60)
-            pdform.DrawString(koumoku34567, mekk, gothic, hidari18, 60)
+            myGraph.DrawString(tekiyou1, Font8, Brushes.Black, 30, 60)
+            myGraph.DrawString(koumoku1, Font8, Brushes.Black, hidari4, 60)
+            myGraph.DrawString(koumoku22, Font8, Brushes.Black, hidari5, 60)
+            myGraph.DrawString(koumoku3, Font8, Brushes.Black, hidari6, 60)
+            myGraph.DrawString(koumoku34, Font8, Brushes.Black, hidari11, 60)
+            myGraph.DrawString(koumoku345, Font8, Brushes.Black, hidari12, 60)
+            myGraph.DrawString(koumoku3456, Font8, Brushes.Black, hidari13, 60)
+            myGraph.DrawString(koumoku34567, Font8, Brushes.Black, hidari18, 60)
 
             Dim sutto5 As Integer = 85 '仕訳配列の開始位置
             Dim current As Integer = 印刷行間() '行間の設定
@@ -766,14 +764,14 @@ Partial Public Class Form1
                 ' The seventh journal amount is aligned against 140 mm.
                 hidari25 = 140 - Len(koumoku2345678) - Len(Replace(koumoku2345678, ",", "")) * 0.425
 
-                pdform.DrawString(tekiyou2, mekk, gothic, 30, sutto5 + GyoCount * current)
-                pdform.DrawString(koumoku2, mekk, gothic, hidari19, sutto5 + GyoCount * current)
-                pdform.DrawString(koumoku23, mekk, gothic, hidari20, sutto5 + GyoCount * current)
-                pdform.DrawString(koumoku234, mekk, gothic, hidari21, sutto5 + GyoCount * current)
-                pdform.DrawString(koumoku2345, mekk, gothic, hidari22, sutto5 + GyoCount * current)
-                pdform.DrawString(koumoku23456, mekk, gothic, hidari23, sutto5 + GyoCount * current)
-                pdform.DrawString(koumoku234567, mekk, gothic, hidari24, sutto5 + GyoCount * current)
-                pdform.DrawString(koumoku2345678, mekk, gothic, hidari25, sutto5 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto5 + GyoCount * current)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, sutto5 + GyoCount * current)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, sutto5 + GyoCount * current)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, sutto5 + GyoCount * current)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, sutto5 + GyoCount * current)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, sutto5 + GyoCount * current)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, sutto5 + GyoCount * current)
+                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, sutto5 + GyoCount * current)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -786,15 +784,15 @@ Partial Public Class Form1
 
             ' Elapsed 6: eight year columns, with right edges up to 153. Both grids need cells 0
             ' to 8.
-            pdform.DrawString(head(0), tekiyou, gothic, 30, 50)
-            pdform.DrawString(head(1), tekiyou, gothic, 54, 50)
-            pdform.DrawString(head(2), tekiyou, gothic, 67, 50)
-            pdform.DrawString(head(3), tekiyou, gothic, 80, 50)
-            pdform.DrawString(head(4), tekiyou, gothic, 93, 50)
-            pdform.DrawString(head(5), tekiyou, gothic, 105, 50)
-            pdform.DrawString(head(6), tekiyou, gothic, 118, 50)
-            pdform.DrawString(head(7), tekiyou, gothic, 131, 50)
-            pdform.DrawString(head(8), tekiyou, gothic, 144, 50)
+            myGraph.DrawString(head(0), Font10, Brushes.Black, 30, 50)
+            myGraph.DrawString(head(1), Font10, Brushes.Black, 54, 50)
+            myGraph.DrawString(head(2), Font10, Brushes.Black, 67, 50)
+            myGraph.DrawString(head(3), Font10, Brushes.Black, 80, 50)
+            myGraph.DrawString(head(4), Font10, Brushes.Black, 93, 50)
+            myGraph.DrawString(head(5), Font10, Brushes.Black, 105, 50)
+            myGraph.DrawString(head(6), Font10, Brushes.Black, 118, 50)
+            myGraph.DrawString(head(7), Font10, Brushes.Black, 131, 50)
+            myGraph.DrawString(head(8), Font10, Brushes.Black, 144, 50)
             Dim tekiyou1 As String
             Dim hidari As Integer
             Dim naka As Integer
@@ -844,15 +842,15 @@ Partial Public Class Form1
             koumoku345678 = migi5.ToString("#,##0")
             ' The eighth income amount is right-aligned against 153 mm.
             hidari31 = 153 - Len(koumoku345678) - Len(Replace(migi5, ",", "")) * 0.425
-            pdform.DrawString(tekiyou1, mekk, gothic, 30, 60)
-            pdform.DrawString(koumoku2394, mekk, gothic, hidari29, 60)
-            pdform.DrawString(koumoku2005, mekk, gothic, hidari30, 60)
-            pdform.DrawString(koumoku3, mekk, gothic, hidari6, 60)
-            pdform.DrawString(koumoku34, mekk, gothic, hidari11, 60)
-            pdform.DrawString(koumoku345, mekk, gothic, hidari12, 60)
-            pdform.DrawString(koumoku3456, mekk, gothic, hidari13, 60)
-            pdform.DrawString(koumoku34567, mekk, gothic, hidari18, 60)
-            pdform.DrawString(koumoku345678, mekk, gothic, hidari31, 60)
+            myGraph.DrawString(tekiyou1, Font8, Brushes.Black, 30, 60)
+            myGraph.DrawString(koumoku2394, Font8, Brushes.Black, hidari29, 60)
+            myGraph.DrawString(koumoku2005, Font8, Brushes.Black, hidari30, 60)
+            myGraph.DrawString(koumoku3, Font8, Brushes.Black, hidari6, 60)
+            myGraph.DrawString(koumoku34, Font8, Brushes.Black, hidari11, 60)
+            myGraph.DrawString(koumoku345, Font8, Brushes.Black, hidari12, 60)
+            myGraph.DrawString(koumoku3456, Font8, Brushes.Black, hidari13, 60)
+            myGraph.DrawString(koumoku34567, Font8, Brushes.Black, hidari18, 60)
+            myGraph.DrawString(koumoku345678, Font8, Brushes.Black, hidari31, 60)
 
             Dim sutto6 As Integer = 85 '仕訳配列の開始位置
             Dim current As Integer = 印刷行間() '行間の設定
@@ -926,15 +924,15 @@ Partial Public Class Form1
                 hidari26 = 153 - Len(koumoku23456789) - Len(Replace(koumoku23456789, ",", "")) * 0.425
 
 
-                pdform.DrawString(tekiyou2, mekk, gothic, 30, sutto6 + GyoCount * current)
-                pdform.DrawString(koumoku2, mekk, gothic, hidari19, sutto6 + GyoCount * current)
-                pdform.DrawString(koumoku23, mekk, gothic, hidari20, sutto6 + GyoCount * current)
-                pdform.DrawString(koumoku234, mekk, gothic, hidari21, sutto6 + GyoCount * current)
-                pdform.DrawString(koumoku2345, mekk, gothic, hidari22, sutto6 + GyoCount * current)
-                pdform.DrawString(koumoku23456, mekk, gothic, hidari23, sutto6 + GyoCount * current)
-                pdform.DrawString(koumoku234567, mekk, gothic, hidari24, sutto6 + GyoCount * current)
-                pdform.DrawString(koumoku2345678, mekk, gothic, hidari25, sutto6 + GyoCount * current)
-                pdform.DrawString(koumoku23456789, mekk, gothic, hidari26, sutto6 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto6 + GyoCount * current)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, sutto6 + GyoCount * current)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, sutto6 + GyoCount * current)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, sutto6 + GyoCount * current)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, sutto6 + GyoCount * current)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, sutto6 + GyoCount * current)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, sutto6 + GyoCount * current)
+                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, sutto6 + GyoCount * current)
+                myGraph.DrawString(koumoku23456789, Font8, Brushes.Black, hidari26, sutto6 + GyoCount * current)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -947,16 +945,16 @@ Partial Public Class Form1
 
             ' Elapsed 7: nine year columns, with right edges up to 166. Both grids need cells 0 to
             ' 9.
-            pdform.DrawString(head(0), tekiyou, gothic, 30, 50)
-            pdform.DrawString(head(1), tekiyou, gothic, 54, 50)
-            pdform.DrawString(head(2), tekiyou, gothic, 67, 50)
-            pdform.DrawString(head(3), tekiyou, gothic, 80, 50)
-            pdform.DrawString(head(4), tekiyou, gothic, 93, 50)
-            pdform.DrawString(head(5), tekiyou, gothic, 105, 50)
-            pdform.DrawString(head(6), tekiyou, gothic, 118, 50)
-            pdform.DrawString(head(7), tekiyou, gothic, 131, 50)
-            pdform.DrawString(head(8), tekiyou, gothic, 144, 50)
-            pdform.DrawString(head(9), tekiyou, gothic, 157, 50)
+            myGraph.DrawString(head(0), Font10, Brushes.Black, 30, 50)
+            myGraph.DrawString(head(1), Font10, Brushes.Black, 54, 50)
+            myGraph.DrawString(head(2), Font10, Brushes.Black, 67, 50)
+            myGraph.DrawString(head(3), Font10, Brushes.Black, 80, 50)
+            myGraph.DrawString(head(4), Font10, Brushes.Black, 93, 50)
+            myGraph.DrawString(head(5), Font10, Brushes.Black, 105, 50)
+            myGraph.DrawString(head(6), Font10, Brushes.Black, 118, 50)
+            myGraph.DrawString(head(7), Font10, Brushes.Black, 131, 50)
+            myGraph.DrawString(head(8), Font10, Brushes.Black, 144, 50)
+            myGraph.DrawString(head(9), Font10, Brushes.Black, 157, 50)
 
             Dim tekiyou1 As String
             Dim hidari As Integer
@@ -1014,16 +1012,16 @@ Partial Public Class Form1
             Dim hidari38 As Decimal = 153 - Len(koumoku2005) - Len(Replace(migi5, ",", "")) * 0.425
             Dim koumoku1001 As String = migi6.ToString("#,##0")
             Dim hidari32 As Decimal = 166 - Len(koumoku1001) - Len(Replace(migi6, ",", "")) * 0.425
-            pdform.DrawString(tekiyou1, mekk, gothic, 30, 60)
-            pdform.DrawString(koumoku1, mekk, gothic, hidari4, 60)
-            pdform.DrawString(koumoku22, mekk, gothic, hidari5, 60)
-            pdform.DrawString(koumoku3, mekk, gothic, hidari6, 60)
-            pdform.DrawString(koumoku34, mekk, gothic, hidari11, 60)
-            pdform.DrawString(koumoku345, mekk, gothic, hidari12, 60)
-            pdform.DrawString(koumoku3456, mekk, gothic, hidari13, 60)
-            pdform.DrawString(koumoku2394, mekk, gothic, hidari29, 60)
-            pdform.DrawString(koumoku2005, mekk, gothic, hidari38, 60)
-            pdform.DrawString(koumoku1001, mekk, gothic, hidari32, 60)
+            myGraph.DrawString(tekiyou1, Font8, Brushes.Black, 30, 60)
+            myGraph.DrawString(koumoku1, Font8, Brushes.Black, hidari4, 60)
+            myGraph.DrawString(koumoku22, Font8, Brushes.Black, hidari5, 60)
+            myGraph.DrawString(koumoku3, Font8, Brushes.Black, hidari6, 60)
+            myGraph.DrawString(koumoku34, Font8, Brushes.Black, hidari11, 60)
+            myGraph.DrawString(koumoku345, Font8, Brushes.Black, hidari12, 60)
+            myGraph.DrawString(koumoku3456, Font8, Brushes.Black, hidari13, 60)
+            myGraph.DrawString(koumoku2394, Font8, Brushes.Black, hidari29, 60)
+            myGraph.DrawString(koumoku2005, Font8, Brushes.Black, hidari38, 60)
+            myGraph.DrawString(koumoku1001, Font8, Brushes.Black, hidari32, 60)
 
 
             Dim sutto7 As Integer = 85 '仕訳配列の開始位置
@@ -1108,16 +1106,16 @@ Partial Public Class Form1
                 hidari40 = 166 - Len(koumoku234567890) - Len(Replace(koumoku234567890, ",", "")) * 0.425
 
 
-                pdform.DrawString(tekiyou2, mekk, gothic, 30, sutto7 + GyoCount * current)
-                pdform.DrawString(koumoku2, mekk, gothic, hidari19, sutto7 + GyoCount * current)
-                pdform.DrawString(koumoku23, mekk, gothic, hidari20, sutto7 + GyoCount * current)
-                pdform.DrawString(koumoku234, mekk, gothic, hidari21, sutto7 + GyoCount * current)
-                pdform.DrawString(koumoku2345, mekk, gothic, hidari22, sutto7 + GyoCount * current)
-                pdform.DrawString(koumoku23456, mekk, gothic, hidari23, sutto7 + GyoCount * current)
-                pdform.DrawString(koumoku234567, mekk, gothic, hidari24, sutto7 + GyoCount * current)
-                pdform.DrawString(koumoku2345678, mekk, gothic, hidari25, sutto7 + GyoCount * current)
-                pdform.DrawString(koumoku23456789, mekk, gothic, hidari26, sutto7 + GyoCount * current)
-                pdform.DrawString(koumoku234567890, mekk, gothic, hidari40, sutto7 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto7 + GyoCount * current)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, sutto7 + GyoCount * current)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, sutto7 + GyoCount * current)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, sutto7 + GyoCount * current)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, sutto7 + GyoCount * current)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, sutto7 + GyoCount * current)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, sutto7 + GyoCount * current)
+                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, sutto7 + GyoCount * current)
+                myGraph.DrawString(koumoku23456789, Font8, Brushes.Black, hidari26, sutto7 + GyoCount * current)
+                myGraph.DrawString(koumoku234567890, Font8, Brushes.Black, hidari40, sutto7 + GyoCount * current)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -1132,17 +1130,17 @@ Partial Public Class Form1
             ' Elapsed 8, the widest layout: eleven year columns from start-1 to start+8, with
             ' right edges up to 179, inside the rules that end at 198. The head(10) heading starts
             ' at 168, about 11 mm left of its edge. Both grids need cells 0 to 10.
-            pdform.DrawString(head(0), tekiyou, gothic, 30, 50)
-            pdform.DrawString(head(1), tekiyou, gothic, 54, 50)
-            pdform.DrawString(head(2), tekiyou, gothic, 67, 50)
-            pdform.DrawString(head(3), tekiyou, gothic, 80, 50)
-            pdform.DrawString(head(4), tekiyou, gothic, 93, 50)
-            pdform.DrawString(head(5), tekiyou, gothic, 105, 50)
-            pdform.DrawString(head(6), tekiyou, gothic, 118, 50)
-            pdform.DrawString(head(7), tekiyou, gothic, 131, 50)
-            pdform.DrawString(head(8), tekiyou, gothic, 144, 50)
-            pdform.DrawString(head(9), tekiyou, gothic, 157, 50)
-            pdform.DrawString(head(10), tekiyou, gothic, 168, 50)
+            myGraph.DrawString(head(0), Font10, Brushes.Black, 30, 50)
+            myGraph.DrawString(head(1), Font10, Brushes.Black, 54, 50)
+            myGraph.DrawString(head(2), Font10, Brushes.Black, 67, 50)
+            myGraph.DrawString(head(3), Font10, Brushes.Black, 80, 50)
+            myGraph.DrawString(head(4), Font10, Brushes.Black, 93, 50)
+            myGraph.DrawString(head(5), Font10, Brushes.Black, 105, 50)
+            myGraph.DrawString(head(6), Font10, Brushes.Black, 118, 50)
+            myGraph.DrawString(head(7), Font10, Brushes.Black, 131, 50)
+            myGraph.DrawString(head(8), Font10, Brushes.Black, 144, 50)
+            myGraph.DrawString(head(9), Font10, Brushes.Black, 157, 50)
+            myGraph.DrawString(head(10), Font10, Brushes.Black, 168, 50)
 
             Dim tekiyou1 As String
             Dim hidari As Integer
@@ -1207,17 +1205,17 @@ Partial Public Class Form1
             ' The last income amount is right-aligned against 179 mm. A large amount such as
             ' 12,345,678 starts at 179 - 10 - 8 * 0.425 = 165.6 mm.
             Dim hidari33 As Decimal = 179 - Len(koumoku0110) - Len(Replace(migi7, ",", "")) * 0.425
-            pdform.DrawString(tekiyou1, mekk, gothic, 30, 60)
-            pdform.DrawString(koumoku1, mekk, gothic, hidari4, 60)
-            pdform.DrawString(koumoku22, mekk, gothic, hidari5, 60)
-            pdform.DrawString(koumoku3, mekk, gothic, hidari6, 60)
-            pdform.DrawString(koumoku34, mekk, gothic, hidari11, 60)
-            pdform.DrawString(koumoku345, mekk, gothic, hidari12, 60)
-            pdform.DrawString(koumoku3456, mekk, gothic, hidari13, 60)
-            pdform.DrawString(koumoku2394, mekk, gothic, hidari29, 60)
-            pdform.DrawString(koumoku2005, mekk, gothic, hidari38, 60)
-            pdform.DrawString(koumoku1001, mekk, gothic, hidari32, 60)
-            pdform.DrawString(koumoku0110, mekk, gothic, hidari33, 60)
+            myGraph.DrawString(tekiyou1, Font8, Brushes.Black, 30, 60)
+            myGraph.DrawString(koumoku1, Font8, Brushes.Black, hidari4, 60)
+            myGraph.DrawString(koumoku22, Font8, Brushes.Black, hidari5, 60)
+            myGraph.DrawString(koumoku3, Font8, Brushes.Black, hidari6, 60)
+            myGraph.DrawString(koumoku34, Font8, Brushes.Black, hidari11, 60)
+            myGraph.DrawString(koumoku345, Font8, Brushes.Black, hidari12, 60)
+            myGraph.DrawString(koumoku3456, Font8, Brushes.Black, hidari13, 60)
+            myGraph.DrawString(koumoku2394, Font8, Brushes.Black, hidari29, 60)
+            myGraph.DrawString(koumoku2005, Font8, Brushes.Black, hidari38, 60)
+            myGraph.DrawString(koumoku1001, Font8, Brushes.Black, hidari32, 60)
+            myGraph.DrawString(koumoku0110, Font8, Brushes.Black, hidari33, 60)
 
 
             Dim sutto8 As Integer = 85 '仕訳配列の開始位置
@@ -1306,17 +1304,17 @@ Partial Public Class Form1
                 ' The last journal amount is aligned against 179 mm.
                 hidari42 = 179 - Len(koumoku2345678901) - Len(Replace(koumoku2345678901, ",", "")) * 0.425
 
-                pdform.DrawString(tekiyou2, mekk, gothic, 30, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku2, mekk, gothic, hidari19, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku23, mekk, gothic, hidari20, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku234, mekk, gothic, hidari21, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku2345, mekk, gothic, hidari22, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku23456, mekk, gothic, hidari23, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku234567, mekk, gothic, hidari24, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku2345678, mekk, gothic, hidari25, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku23456789, mekk, gothic, hidari26, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku234567890, mekk, gothic, hidari40, sutto8 + GyoCount * current)
-                pdform.DrawString(koumoku2345678901, mekk, gothic, hidari42, sutto8 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku23456789, Font8, Brushes.Black, hidari26, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku234567890, Font8, Brushes.Black, hidari40, sutto8 + GyoCount * current)
+                myGraph.DrawString(koumoku2345678901, Font8, Brushes.Black, hidari42, sutto8 + GyoCount * current)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1

@@ -188,7 +188,6 @@ Public Class Form3
         ' 用紙にテキストを描画
         Dim myGraph As Graphics = e.Graphics
         Dim myPen As New Pen(Color.Black, 0.3)
-        Dim myLine As Pen = New Pen(Color.Black, 0.1)
 
         ' 座標の単位をmmに変更する
         ミリ単位にする(myGraph)
