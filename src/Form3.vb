@@ -98,11 +98,11 @@ Public Class Form3
     End Sub
 
     Private Sub 検索Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 検索Button.Click
-        Dim KeyWordst As String
+        Dim KeyWords As String
 
-        KeyWordst = InputBox("表示する年月を2008/01のように入力してください", "")
+        KeyWords = InputBox("表示する年月を2008/01のように入力してください", "")
 
-        日記BindingSource.Filter = "日記日付 Like '" & KeyWordst.Replace("'", "''") & "%'"
+        日記BindingSource.Filter = "日記日付 Like '" & KeyWords.Replace("'", "''") & "%'"
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
@@ -133,11 +133,11 @@ Public Class Form3
     End Sub
 
     Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
-        Dim KeyWordst As String
+        Dim KeyWords As String
 
-        KeyWordst = InputBox("印刷する年月を2007/03のように入力してください", "印刷")
+        KeyWords = InputBox("印刷する年月を2007/03のように入力してください", "印刷")
 
-        TextBox1.Text = KeyWordst
+        TextBox1.Text = KeyWords
 
         ' Printing starts again from the first grid row.
         rnum = 0
@@ -184,7 +184,6 @@ Public Class Form3
         Dim Font12 As Font = 印刷Font(12)
         Dim Font10 As Font = 印刷Font(10)
         Dim Font8 As Font = 印刷Font(8)
-        Dim Brushes As Brush = System.Drawing.Brushes.Black
         ' 用紙にテキストを描画
         Dim myGraph As Graphics = e.Graphics
         Dim myPen As New Pen(Color.Black, 0.3)
@@ -192,16 +191,15 @@ Public Class Form3
         ' 座標の単位をmmに変更する
         ミリ単位にする(myGraph)
 
-        Dim sdate As String = TextBox1.Text + " 日記データ"
         Dim Header(20) As String
 
-        Header(0) = ("日付")
-        Header(1) = ("日記")
-        Header(6) = (sdate)
+        Header(0) = "日付"
+        Header(1) = "日記"
+        Header(6) = TextBox1.Text + " 日記データ"
 
-        myGraph.DrawString(Header(0), Font10, Brushes, 30, 50)
-        myGraph.DrawString(Header(1), Font10, Brushes, 60, 50)
-        myGraph.DrawString(Header(6), Font12, Brushes, 120, 35)
+        myGraph.DrawString(Header(0), Font10, Brushes.Black, 30, 50)
+        myGraph.DrawString(Header(1), Font10, Brushes.Black, 60, 50)
+        myGraph.DrawString(Header(6), Font12, Brushes.Black, 120, 35)
         myGraph.DrawLine(myPen, 30, 55, 180, 55)
 
         '行数を設定
@@ -223,22 +221,21 @@ Public Class Form3
                 Exit Do
             End If
 
-            Dim bango As String = 日記DataGridView.Rows(rnum).Cells(0).Value.ToString()
-            Dim nodename As String = 日記DataGridView.Rows(rnum).Cells(1).Value.ToString()
+            Dim 日付 As String = 日記DataGridView.Rows(rnum).Cells(0).Value.ToString()
+            Dim 本文 As String = 日記DataGridView.Rows(rnum).Cells(1).Value.ToString()
 
             '行の縦位置
             Dim y As Integer = top + CCount * height
             'マージン
-            myGraph.DrawString(bango, Font8, Brushes, 31, y)
-            myGraph.DrawString(nodename, Font8, Brushes, 60, y)
+            myGraph.DrawString(日付, Font8, Brushes.Black, 31, y)
+            myGraph.DrawString(本文, Font8, Brushes.Black, 60, y)
             rnum += 1
 
             CCount += 1
         Loop
 
         CurrentPage += 1
-        Dim Font As Font = 印刷Font(10)
-        e.Graphics.DrawString("PAGE " & CurrentPage.ToString(), Font, System.Drawing.Brushes.Black, 180, 15)
+        e.Graphics.DrawString("PAGE " & CurrentPage.ToString(), Font10, Brushes.Black, 180, 15)
     End Sub
 
 End Class
