@@ -176,9 +176,8 @@ Partial Public Class Form1
             ' PAGE 1 on the first page. It is raised once per call, so it matches the number of
             ' pages produced.
             CurrentPage += 1
-            Dim fnt As Font = 印刷Font(10)  'フォント
             ' The page number goes in the top right corner, above the title at y=35.
-            e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
+            e.Graphics.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 1) Then
 
@@ -274,8 +273,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As Font = 印刷Font(10)  'フォント
-            e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
+            e.Graphics.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 2) Then
 
@@ -380,8 +378,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As Font = 印刷Font(10)  'フォント
-            e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
+            e.Graphics.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 3) Then
 
@@ -499,8 +496,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As Font = 印刷Font(10)  'フォント
-            e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
+            e.Graphics.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 4) Then
 
@@ -635,8 +631,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As Font = 印刷Font(10)  'フォント
-            e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
+            e.Graphics.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)   'ページ数
 
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 5) Then
@@ -777,8 +772,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As Font = 印刷Font(10)  'フォント
-            e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
+            e.Graphics.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 6) Then
 
@@ -938,8 +932,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As Font = 印刷Font(10)  'フォント
-            e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
+            e.Graphics.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)   'ページ数
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 7) Then
 
@@ -1121,8 +1114,7 @@ Partial Public Class Form1
                 GyoCount = GyoCount + 1
             Loop
             CurrentPage += 1
-            Dim fnt As Font = 印刷Font(10)  'フォント
-            e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
+            e.Graphics.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)   'ページ数
 
 
         ElseIf nendo = CInt(ライセンスTextBox1.Text.Substring(0, 4) + 8) Then
@@ -1322,8 +1314,7 @@ Partial Public Class Form1
             ' The page number is drawn the same way in every branch, so each printed page is
             ' numbered whichever layout was chosen.
             CurrentPage += 1
-            Dim fnt As Font = 印刷Font(10)  'フォント
-            e.Graphics.DrawString("PAGE " & CurrentPage, fnt, Brushes.Black, 180, 15)   'ページ数
+            e.Graphics.DrawString("PAGE " & CurrentPage, Font10, Brushes.Black, 180, 15)   'ページ数
 
 
         End If
