@@ -8,7 +8,6 @@ Partial Public Class Form1
     '抽出処理
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
 
-        Dim monthshort As String
         Dim monthlong As String
         Dim month As String
 
@@ -24,9 +23,7 @@ Partial Public Class Form1
         支出データBindingSource.RemoveFilter()
         'Filter property sets or returns a filter to apply to the records in the underlying data source.
         '↓指定した文字列で部分一致する日付を抽出
-        monthshort = monthlong
-
-        支出データBindingSource.Filter = "支出日 Like '" + monthshort + "%'"
+        支出データBindingSource.Filter = "支出日 Like '" + monthlong + "%'"
 
         ' The & here joins strings, so 0 & 1 is the text "01", which matches the two-digit month
         ' from the "MM" format. Months 10 to 12 compare against plain numbers instead. Exactly one

@@ -106,14 +106,14 @@ Partial Public Class Form1
         TextBox54.Visible = False
         TextBox55.Visible = False
 
-        ' Before each filter, worD is rebuilt as TextBox3's text plus "/MM". With the "%" wildcard
-        ' it selects rows whose date text begins with that year and month, so TextBox3 must hold
-        ' the year written the same way as the stored dates.
-        Dim worD As String
+        ' Before each filter, monthlong is rebuilt as TextBox3's text plus "/MM". With the "%"
+        ' wildcard it selects rows whose date text begins with that year and month, so TextBox3
+        ' must hold the year written the same way as the stored dates.
+        Dim monthlong As String
 
         '収入データの1月～12月を集計する
-        worD = TextBox3.Text & "/01"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/01"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         ' The totals are Integer, so a running sum beyond Integer.MaxValue raises an
         ' OverflowException instead of wrapping.
         Dim income01 As Integer = 0
@@ -124,78 +124,78 @@ Partial Public Class Form1
             income01 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/02"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/02"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income02 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income02 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/03"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/03"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income03 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income03 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/04"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/04"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income04 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income04 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/05"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/05"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income05 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income05 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/06"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/06"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income06 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income06 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/07"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/07"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income07 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income07 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/08"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/08"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income08 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income08 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/09"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/09"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income09 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income09 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/10"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/10"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income10 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income10 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/11"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/11"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income11 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income11 += 収入データDataGridView1.Rows(i).Cells(15).Value
         Next i
 
-        worD = TextBox3.Text & "/12"
-        収入データBindingSource.Filter = "収入日 Like '" & worD & "%'"
+        monthlong = TextBox3.Text & "/12"
+        収入データBindingSource.Filter = "収入日 Like '" & monthlong & "%'"
         Dim income12 As Integer = 0
         For i As Integer = 0 To 収入データDataGridView1.RowCount - 1
             income12 += 収入データDataGridView1.Rows(i).Cells(15).Value
@@ -226,8 +226,8 @@ Partial Public Class Form1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
             ' 仕訳 Like 'siwake%' matches by prefix, so expense rows whose category only starts with
             ' this row's name are added in as well.
-            worD = TextBox3.Text & "/01"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/01"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             ' beforeCost restarts at 0 for every category and month, so a category with no rows
             ' that month gets 0 written, replacing whatever the cell held.
             Dim beforeCost As Integer = 0
@@ -244,8 +244,8 @@ Partial Public Class Form1
         ' that month's number. The column index and the suffix must change together.
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/02"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/02"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -255,8 +255,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/03"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/03"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -266,8 +266,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/04"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/04"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -277,8 +277,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/05"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/05"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -288,8 +288,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/06"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/06"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -299,8 +299,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/07"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/07"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -310,8 +310,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/08"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/08"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -321,8 +321,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/09"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/09"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -332,8 +332,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/10"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/10"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -343,8 +343,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/11"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/11"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
@@ -354,8 +354,8 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 仕訳DataGridView1.RowCount - 1
             siwake = 仕訳DataGridView1.Rows(i).Cells(0).Value
-            worD = TextBox3.Text & "/12"
-            支出データBindingSource.Filter = "支出日 Like '" & worD & "%' And 仕訳 Like '" & siwake & "%'"
+            monthlong = TextBox3.Text & "/12"
+            支出データBindingSource.Filter = "支出日 Like '" & monthlong & "%' And 仕訳 Like '" & siwake & "%'"
             Dim beforeCost As Integer = 0
             For i2 As Integer = 0 To 支出データDataGridView.RowCount - 1
                 beforeCost += 支出データDataGridView.Rows(i2).Cells(3).Value
