@@ -1,7 +1,5 @@
 Imports System.Data.OleDb
 Imports System.IO
-Imports System.Drawing.Printing
-Imports System.Windows.Forms.DataGridView
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

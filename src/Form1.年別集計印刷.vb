@@ -1,7 +1,3 @@
-Imports System.Math
-Imports Microsoft.VisualBasic.FileIO
-Imports System.Data.OleDb
-
 Partial Public Class Form1
     Inherits Form
 
