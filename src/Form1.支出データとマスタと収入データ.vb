@@ -264,7 +264,7 @@ Partial Public Class Form1
 
 #End Region
 
-#Region "支出bindingsource"
+#Region "支出BindingSource"
     ''' <summary>
     ''' The new row stays uncommitted until EndEdit in Button15_Click, which is also the only place
     ''' it is written.
@@ -304,11 +304,7 @@ Partial Public Class Form1
     ''' alone can narrow the list. Single quotes are doubled so typed text stays inside the literal.
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
-        Dim text1 As String
-        text1 = TextBox1.Text
-        Dim text2 As String
-        text2 = TextBox2.Text
-        支出BindingSource.Filter = "支出内容 Like '%" + Replace(text1, "'", "''") + "%' And 仕訳 Like '%" + Replace(text2, "'", "''") + "%'"
+        支出BindingSource.Filter = "支出内容 Like '%" + Replace(TextBox1.Text, "'", "''") + "%' And 仕訳 Like '%" + Replace(TextBox2.Text, "'", "''") + "%'"
     End Sub
 
     ''' <summary>
@@ -316,11 +312,7 @@ Partial Public Class Form1
     ''' both expressions identical.
     ''' </summary>
     Private Sub Button18_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Button18.KeyPress
-        Dim text1 As String
-        text1 = TextBox1.Text
-        Dim text2 As String
-        text2 = TextBox2.Text
-        支出BindingSource.Filter = "支出内容 Like '%" + Replace(text1, "'", "''") + "%' And 仕訳 Like '%" + Replace(text2, "'", "''") + "%'"
+        支出BindingSource.Filter = "支出内容 Like '%" + Replace(TextBox1.Text, "'", "''") + "%' And 仕訳 Like '%" + Replace(TextBox2.Text, "'", "''") + "%'"
     End Sub
 
     ''' <summary>
@@ -361,7 +353,7 @@ Partial Public Class Form1
 
 #End Region
 
-#Region "仕訳bindingsource"
+#Region "仕訳BindingSource"
 
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         仕訳BindingSource.AddNew()
