@@ -259,7 +259,7 @@ Partial Public Class Form1
     ''' Adds a blank expense row and stamps it with the picker's date and weekday.
     ''' </summary>
     Private Sub 新規追加Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規追加Button.Click
-        Dim youbi As Date
+        Dim dt As Date
 
         支出データBindingSource.AddNew()
 
@@ -269,9 +269,9 @@ Partial Public Class Form1
         ' the date. The Date becomes text in the current culture's short date form. The month
         ' filters find the row only when that text starts with yyyy/MM. Cells(1) is addressed by
         ' position, so reordering the grid's columns changes which cell receives the date.
-        youbi = DateTimePicker1.Value.Date
+        dt = DateTimePicker1.Value.Date
 
-        支出データDataGridView.CurrentRow.Cells(1).Value = DateTimePicker1.Value.Date & "(" & DateAndTime.WeekdayName(Weekday(youbi, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
+        支出データDataGridView.CurrentRow.Cells(1).Value = DateTimePicker1.Value.Date & "(" & DateAndTime.WeekdayName(Weekday(dt, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
 
     End Sub
 
@@ -293,11 +293,11 @@ Partial Public Class Form1
     ''' same format used for a new row.
     ''' </summary>
     Private Sub 支出データDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles 支出データDataGridView.CellDoubleClick
-        Dim youbi As Date
+        Dim dt As Date
 
-        youbi = DateTimePicker1.Value.Date
+        dt = DateTimePicker1.Value.Date
 
-        支出データDataGridView.CurrentRow.Cells(1).Value = DateTimePicker1.Value.Date & "(" & DateAndTime.WeekdayName(Weekday(youbi, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
+        支出データDataGridView.CurrentRow.Cells(1).Value = DateTimePicker1.Value.Date & "(" & DateAndTime.WeekdayName(Weekday(dt, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
         ' Mono's double-click leaves the cell's editor open with the old text, which ending the edit
         ' writes back.
         支出データDataGridView.RefreshEdit()
