@@ -106,8 +106,8 @@ Public Class Form3
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        Dim DateString As Date = DateTimePicker1.Value.Date
-        日記日付TextBox.Text = DateTimePicker1.Value.Date & "(" & WeekdayName(Weekday(DateString), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
+        Dim dt As Date = DateTimePicker1.Value.Date
+        日記日付TextBox.Text = DateTimePicker1.Value.Date & "(" & WeekdayName(Weekday(dt), False, FirstDayOfWeek.Sunday).Substring(0, 1) & ")"
         ' Mono's EndEdit does not take text set by code into the row, as Windows does when it is saved.
         日記日付TextBox.DataBindings("Text").WriteValue()
         日記TextBox.Focus()
