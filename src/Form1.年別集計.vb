@@ -67,15 +67,15 @@ Partial Public Class Form1
         'データグリッド初期化処理
 
         '収入
-        For xjj = 1 To 13
-            収入データDataGridView1.Rows(0).Cells(xjj).Value = ""
+        For j = 1 To 13
+            収入データDataGridView1.Rows(0).Cells(j).Value = ""
         Next
         '支出
         For W = 0 To 仕訳DataGridView1.RowCount - 1
             ' Columns 1 to 13 of every category row are set to empty strings, so columns the
             ' chosen branch does not fill show blank instead of totals from an earlier click.
-            For xa = 1 To 13
-                仕訳DataGridView1.Rows(W).Cells(xa).Value = ""
+            For j = 1 To 13
+                仕訳DataGridView1.Rows(W).Cells(j).Value = ""
             Next
         Next
 
