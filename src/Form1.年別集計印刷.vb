@@ -107,11 +107,11 @@ Partial Public Class Form1
             myGraph.DrawString(koumoku22, Font8, Brushes.Black, hidari12, 60)
 
             ' The first journal row is printed at y=85 mm, below the section label at 75.
-            Dim sutto0 As Integer = 85 '仕訳配列の開始位置
+            Dim top As Integer = 85 '仕訳配列の開始位置
             ' Font.Height is a pixel value; here half of it, rounded to an Integer, is used
             ' directly as the row pitch in millimetres. With a pitch of 6, for instance, the 28th
             ' row lands at 85 + 27 * 6 = 247 mm.
-            Dim current As Integer = 印刷行間() '行間の設定
+            Dim height As Integer = 印刷行間() '行間の設定
             ' At most 28 journal rows go on one page; raise this only together with the pitch, or
             ' the rows run off the bottom of the page.
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
@@ -159,9 +159,9 @@ Partial Public Class Form1
                 ' Every cell of a row shares one y, 85 + GyoCount * pitch. GyoCount restarts at 0
                 ' on each page while rnum does not, so the first row of every page prints at 85
                 ' mm.
-                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto0 + GyoCount * current)
-                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari, sutto0 + GyoCount * current)
-                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari2, sutto0 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, top + GyoCount * height)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari, top + GyoCount * height)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari2, top + GyoCount * height)
 
                 ' rnum must advance inside the loop. It is the only thing that moves the next page
                 ' on, and the loop stops only when it reaches RowCount exactly.
@@ -218,8 +218,8 @@ Partial Public Class Form1
 
 
 
-            Dim sutto1 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = 印刷行間() '行間の設定
+            Dim top As Integer = 85 '仕訳配列の開始位置
+            Dim height As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' The same continuation as in the first branch: carry on from rnum, at most 28 rows,
@@ -260,10 +260,10 @@ Partial Public Class Form1
                 ' 81.3 mm.
                 hidari9 = 88 - Len(koumoku234) - Len(Replace(koumoku234, ",", "")) * 0.425
 
-                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto1 + GyoCount * current)
-                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari7, sutto1 + GyoCount * current)
-                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari8, sutto1 + GyoCount * current)
-                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari9, sutto1 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, top + GyoCount * height)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari7, top + GyoCount * height)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari8, top + GyoCount * height)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari9, top + GyoCount * height)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -315,8 +315,8 @@ Partial Public Class Form1
             myGraph.DrawString(koumoku34, Font8, Brushes.Black, hidari11, 60)
 
 
-            Dim sutto2 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = 印刷行間() '行間の設定
+            Dim top As Integer = 85 '仕訳配列の開始位置
+            Dim height As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging works exactly as in the earlier branches; only the number of cells
@@ -364,11 +364,11 @@ Partial Public Class Form1
                 hidari16 = 101 - Len(koumoku2345) - Len(Replace(koumoku2345, ",", "")) * 0.425
 
 
-                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto2 + GyoCount * current)
-                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari13, sutto2 + GyoCount * current)
-                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari14, sutto2 + GyoCount * current)
-                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari15, sutto2 + GyoCount * current)
-                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari16, sutto2 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, top + GyoCount * height)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari13, top + GyoCount * height)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari14, top + GyoCount * height)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari15, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari16, top + GyoCount * height)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -429,8 +429,8 @@ Partial Public Class Form1
             myGraph.DrawString(koumoku34, Font8, Brushes.Black, hidari11, 60)
             myGraph.DrawString(koumoku345, Font8, Brushes.Black, hidari12, 60)
 
-            Dim sutto3 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = 印刷行間() '行間の設定
+            Dim top As Integer = 85 '仕訳配列の開始位置
+            Dim height As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -481,12 +481,12 @@ Partial Public Class Form1
                 ' The fifth journal amount is aligned against 114 mm.
                 hidari17 = 114 - Len(koumoku23456) - Len(Replace(koumoku23456, ",", "")) * 0.425
 
-                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto3 + GyoCount * current)
-                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari7, sutto3 + GyoCount * current)
-                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari8, sutto3 + GyoCount * current)
-                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari9, sutto3 + GyoCount * current)
-                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari10, sutto3 + GyoCount * current)
-                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari17, sutto3 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, top + GyoCount * height)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari7, top + GyoCount * height)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari8, top + GyoCount * height)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari9, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari10, top + GyoCount * height)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari17, top + GyoCount * height)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -554,8 +554,8 @@ Partial Public Class Form1
             myGraph.DrawString(koumoku3456, Font8, Brushes.Black, hidari13, 60)
 
 
-            Dim sutto4 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = 印刷行間() '行間の設定
+            Dim top As Integer = 85 '仕訳配列の開始位置
+            Dim height As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -614,13 +614,13 @@ Partial Public Class Form1
                 ' The sixth journal amount is aligned against 127 mm.
                 hidari15 = 127 - Len(koumoku234567) - Len(Replace(koumoku234567, ",", "")) * 0.425
 
-                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto4 + GyoCount * current)
-                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari7, sutto4 + GyoCount * current)
-                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari8, sutto4 + GyoCount * current)
-                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari9, sutto4 + GyoCount * current)
-                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari10, sutto4 + GyoCount * current)
-                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari14, sutto4 + GyoCount * current)
-                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari15, sutto4 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, top + GyoCount * height)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari7, top + GyoCount * height)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari8, top + GyoCount * height)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari9, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari10, top + GyoCount * height)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari14, top + GyoCount * height)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari15, top + GyoCount * height)
 
 
                 rnum = rnum + 1  'カウント
@@ -696,8 +696,8 @@ Partial Public Class Form1
             myGraph.DrawString(koumoku3456, Font8, Brushes.Black, hidari13, 60)
             myGraph.DrawString(koumoku34567, Font8, Brushes.Black, hidari18, 60)
 
-            Dim sutto5 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = 印刷行間() '行間の設定
+            Dim top As Integer = 85 '仕訳配列の開始位置
+            Dim height As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -755,14 +755,14 @@ Partial Public Class Form1
                 ' The seventh journal amount is aligned against 140 mm.
                 hidari25 = 140 - Len(koumoku2345678) - Len(Replace(koumoku2345678, ",", "")) * 0.425
 
-                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto5 + GyoCount * current)
-                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, sutto5 + GyoCount * current)
-                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, sutto5 + GyoCount * current)
-                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, sutto5 + GyoCount * current)
-                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, sutto5 + GyoCount * current)
-                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, sutto5 + GyoCount * current)
-                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, sutto5 + GyoCount * current)
-                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, sutto5 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, top + GyoCount * height)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, top + GyoCount * height)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, top + GyoCount * height)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, top + GyoCount * height)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, top + GyoCount * height)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, top + GyoCount * height)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -842,8 +842,8 @@ Partial Public Class Form1
             myGraph.DrawString(koumoku34567, Font8, Brushes.Black, hidari18, 60)
             myGraph.DrawString(koumoku345678, Font8, Brushes.Black, hidari31, 60)
 
-            Dim sutto6 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = 印刷行間() '行間の設定
+            Dim top As Integer = 85 '仕訳配列の開始位置
+            Dim height As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -914,15 +914,15 @@ Partial Public Class Form1
                 hidari26 = 153 - Len(koumoku23456789) - Len(Replace(koumoku23456789, ",", "")) * 0.425
 
 
-                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto6 + GyoCount * current)
-                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, sutto6 + GyoCount * current)
-                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, sutto6 + GyoCount * current)
-                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, sutto6 + GyoCount * current)
-                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, sutto6 + GyoCount * current)
-                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, sutto6 + GyoCount * current)
-                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, sutto6 + GyoCount * current)
-                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, sutto6 + GyoCount * current)
-                myGraph.DrawString(koumoku23456789, Font8, Brushes.Black, hidari26, sutto6 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, top + GyoCount * height)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, top + GyoCount * height)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, top + GyoCount * height)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, top + GyoCount * height)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, top + GyoCount * height)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, top + GyoCount * height)
+                myGraph.DrawString(koumoku23456789, Font8, Brushes.Black, hidari26, top + GyoCount * height)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -1013,8 +1013,8 @@ Partial Public Class Form1
             myGraph.DrawString(koumoku1001, Font8, Brushes.Black, hidari32, 60)
 
 
-            Dim sutto7 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = 印刷行間() '行間の設定
+            Dim top As Integer = 85 '仕訳配列の開始位置
+            Dim height As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -1095,16 +1095,16 @@ Partial Public Class Form1
                 hidari40 = 166 - Len(koumoku234567890) - Len(Replace(koumoku234567890, ",", "")) * 0.425
 
 
-                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto7 + GyoCount * current)
-                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, sutto7 + GyoCount * current)
-                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, sutto7 + GyoCount * current)
-                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, sutto7 + GyoCount * current)
-                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, sutto7 + GyoCount * current)
-                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, sutto7 + GyoCount * current)
-                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, sutto7 + GyoCount * current)
-                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, sutto7 + GyoCount * current)
-                myGraph.DrawString(koumoku23456789, Font8, Brushes.Black, hidari26, sutto7 + GyoCount * current)
-                myGraph.DrawString(koumoku234567890, Font8, Brushes.Black, hidari40, sutto7 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, top + GyoCount * height)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, top + GyoCount * height)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, top + GyoCount * height)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, top + GyoCount * height)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, top + GyoCount * height)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, top + GyoCount * height)
+                myGraph.DrawString(koumoku23456789, Font8, Brushes.Black, hidari26, top + GyoCount * height)
+                myGraph.DrawString(koumoku234567890, Font8, Brushes.Black, hidari40, top + GyoCount * height)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
@@ -1206,8 +1206,8 @@ Partial Public Class Form1
             myGraph.DrawString(koumoku0110, Font8, Brushes.Black, hidari33, 60)
 
 
-            Dim sutto8 As Integer = 85 '仕訳配列の開始位置
-            Dim current As Integer = 印刷行間() '行間の設定
+            Dim top As Integer = 85 '仕訳配列の開始位置
+            Dim height As Integer = 印刷行間() '行間の設定
             Dim GyoTotal As Integer = 28 '１頁ごとの行数
             Dim GyoCount As Integer = 0
             ' Journal paging is the same as in the earlier branches.
@@ -1292,17 +1292,17 @@ Partial Public Class Form1
                 ' The last journal amount is aligned against 179 mm.
                 hidari42 = 179 - Len(koumoku2345678901) - Len(Replace(koumoku2345678901, ",", "")) * 0.425
 
-                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku23456789, Font8, Brushes.Black, hidari26, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku234567890, Font8, Brushes.Black, hidari40, sutto8 + GyoCount * current)
-                myGraph.DrawString(koumoku2345678901, Font8, Brushes.Black, hidari42, sutto8 + GyoCount * current)
+                myGraph.DrawString(tekiyou2, Font8, Brushes.Black, 30, top + GyoCount * height)
+                myGraph.DrawString(koumoku2, Font8, Brushes.Black, hidari19, top + GyoCount * height)
+                myGraph.DrawString(koumoku23, Font8, Brushes.Black, hidari20, top + GyoCount * height)
+                myGraph.DrawString(koumoku234, Font8, Brushes.Black, hidari21, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345, Font8, Brushes.Black, hidari22, top + GyoCount * height)
+                myGraph.DrawString(koumoku23456, Font8, Brushes.Black, hidari23, top + GyoCount * height)
+                myGraph.DrawString(koumoku234567, Font8, Brushes.Black, hidari24, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345678, Font8, Brushes.Black, hidari25, top + GyoCount * height)
+                myGraph.DrawString(koumoku23456789, Font8, Brushes.Black, hidari26, top + GyoCount * height)
+                myGraph.DrawString(koumoku234567890, Font8, Brushes.Black, hidari40, top + GyoCount * height)
+                myGraph.DrawString(koumoku2345678901, Font8, Brushes.Black, hidari42, top + GyoCount * height)
 
                 rnum = rnum + 1  'カウント
                 GyoCount = GyoCount + 1
