@@ -359,13 +359,11 @@ Partial Public Class Form1
         Dim nowdate2 As Date
         Dim today2 As String
         Dim thismonth2 As String
-        Dim currentmonth2 As String
 
         支出データBindingSource.RemoveFilter()
 
         nowdate2 = DateTime.Now
         today2 = nowdate2.ToString("yyyy/")
-        currentmonth2 = nowdate2.ToString("MM")
         thismonth2 = today2 & 0 & 2
 
         monthfilter2 = "支出日 Like '" & thismonth2 & "%'"
@@ -393,13 +391,11 @@ Partial Public Class Form1
         Dim nowdate3 As Date
         Dim today3 As String
         Dim thismonth3 As String
-        Dim currentmonth3 As String
 
         支出データBindingSource.RemoveFilter()
 
         nowdate3 = DateTime.Now
         today3 = nowdate3.ToString("yyyy/")
-        currentmonth3 = nowdate3.ToString("MM")
         thismonth3 = today3 & 0 & 3
 
         monthfilter3 = "支出日 Like '" & thismonth3 & "%'"
@@ -424,13 +420,11 @@ Partial Public Class Form1
         Dim nowdate4 As Date
         Dim today4 As String
         Dim thismonth4 As String
-        Dim currentmonth4 As String
 
         支出データBindingSource.RemoveFilter()
 
         nowdate4 = DateTime.Now
         today4 = nowdate4.ToString("yyyy/")
-        currentmonth4 = nowdate4.ToString("MM")
         thismonth4 = today4 & 0 & 4
 
         monthfilter4 = "支出日 Like '" & thismonth4 & "%'"
@@ -457,13 +451,11 @@ Partial Public Class Form1
         Dim nowdate5 As Date
         Dim today5 As String
         Dim thismonth5 As String
-        Dim currentmonth5 As String
 
         支出データBindingSource.RemoveFilter()
 
         nowdate5 = DateTime.Now
         today5 = nowdate5.ToString("yyyy/")
-        currentmonth5 = nowdate5.ToString("MM")
         thismonth5 = today5 & 0 & 5
 
         monthfilter5 = "支出日 Like '" & thismonth5 & "%'"
@@ -490,13 +482,11 @@ Partial Public Class Form1
         Dim nowdate6 As Date
         Dim today6 As String
         Dim thismonth6 As String
-        Dim currentmonth6 As String
 
         支出データBindingSource.RemoveFilter()
 
         nowdate6 = DateTime.Now
         today6 = nowdate6.ToString("yyyy/")
-        currentmonth6 = nowdate6.ToString("MM")
         thismonth6 = today6 & 0 & 6
 
         monthfilter6 = "支出日 Like '" & thismonth6 & "%'"
@@ -522,13 +512,11 @@ Partial Public Class Form1
         Dim nowdate7 As Date
         Dim today7 As String
         Dim thismonth7 As String
-        Dim currentmonth7 As String
 
         支出データBindingSource.RemoveFilter()
 
         nowdate7 = DateTime.Now
         today7 = nowdate7.ToString("yyyy/")
-        currentmonth7 = nowdate7.ToString("MM")
         thismonth7 = today7 & 0 & 7
 
         monthfilter7 = "支出日 Like '" & thismonth7 & "%'"
@@ -555,13 +543,11 @@ Partial Public Class Form1
         Dim nowdate8 As Date
         Dim today8 As String
         Dim thismonth8 As String
-        Dim currentmonth8 As String
 
         支出データBindingSource.RemoveFilter()
 
         nowdate8 = DateTime.Now
         today8 = nowdate8.ToString("yyyy/")
-        currentmonth8 = nowdate8.ToString("MM")
         thismonth8 = today8 & 0 & 8
 
         monthfilter8 = "支出日 Like '" & thismonth8 & "%'"
@@ -588,13 +574,11 @@ Partial Public Class Form1
         Dim nowdate9 As Date
         Dim today9 As String
         Dim thismonth9 As String
-        Dim currentmonth9 As String
 
         支出データBindingSource.RemoveFilter()
 
         nowdate9 = DateTime.Now
         today9 = nowdate9.ToString("yyyy/")
-        currentmonth9 = nowdate9.ToString("MM")
         thismonth9 = today9 & 0 & 9
 
         monthfilter9 = "支出日 Like '" & thismonth9 & "%'"
@@ -621,14 +605,12 @@ Partial Public Class Form1
         Dim nowdate10 As Date
         Dim today10 As String
         Dim thismonth10 As String
-        Dim currentmonth10 As String
 
         支出データBindingSource.RemoveFilter()
 
 
         nowdate10 = DateTime.Now
         today10 = nowdate10.ToString("yyyy/")
-        currentmonth10 = nowdate10.ToString("MM")
         ' Months 10 to 12 are already two digits, so no 0 is added before them.
         thismonth10 = today10 & 10
 
@@ -656,14 +638,12 @@ Partial Public Class Form1
         Dim nowdate11 As Date
         Dim today11 As String
         Dim thismonth11 As String
-        Dim currentmonth11 As String
 
         支出データBindingSource.RemoveFilter()
 
 
         nowdate11 = DateTime.Now
         today11 = nowdate11.ToString("yyyy/")
-        currentmonth11 = nowdate11.ToString("MM")
         thismonth11 = today11 & 11
 
         monthfilter11 = "支出日 Like '" & thismonth11 & "%'"
@@ -690,14 +670,12 @@ Partial Public Class Form1
         Dim nowdate12 As Date
         Dim today12 As String
         Dim thismonth12 As String
-        Dim currentmonth12 As String
 
         支出データBindingSource.RemoveFilter()
 
 
         nowdate12 = DateTime.Now
         today12 = nowdate12.ToString("yyyy/")
-        currentmonth12 = nowdate12.ToString("MM")
         thismonth12 = today12 & 12
 
         monthfilter12 = "支出日 Like '" & thismonth12 & "%'"
